@@ -6,7 +6,7 @@ Imports System.Web
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'display version
         Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")

@@ -108,8 +108,8 @@ Module modMain
         Dim comments As String
     End Structure
     ''' <summary>
-    ''' This and the other arrays here stay Nothing until they are sized with ReDim or assigned.
-    ''' Reading Length or UBound before that throws, so check for Nothing first.
+    ''' This and the arrays declared without a size stay Nothing until they are sized with ReDim
+    ''' or assigned. Reading Length or UBound before that throws, so check for Nothing first.
     ''' </summary>
     Public mySchedule() As Schedule
 
@@ -334,12 +334,12 @@ Module modMain
     Public BookedFlights() As Integer
     Public DispatchedFlights() As Integer
     Public SelFltID As Integer
-    Public FlightShare() As Decimal
+    Public FlightShare(3) As Decimal
     Public EstFuel As String
-    Public DeWeather() As String
-    Public ArWeather() As String
-    Public DeNavData() As String
-    Public ArNavData() As String
+    Public DeWeather(1) As String
+    Public ArWeather(1) As String
+    Public DeNavData(2) As String
+    Public ArNavData(2) As String
 
     Public FlightProgress As Integer
     Public MainFltCnt As Long
@@ -373,10 +373,9 @@ Module modMain
     Public VRChk As Boolean
     Public V2Chk As Boolean
     ''' <summary>
-    ''' Sized separately from the other arrays. Indexing into it before a ReDim throws, because it
-    ''' starts as Nothing.
+    ''' One airborne-tick counter for each autopilot and autothrottle mode, 0 to 6.
     ''' </summary>
-    Public APCnt() As Long
+    Public APCnt(6) As Long
     Public PaxWeight As Integer
     Public CarWeight As Integer
     Public FlightsUploaded As Boolean

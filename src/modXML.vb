@@ -195,6 +195,7 @@ Module modXML
                 myVersion = CInt(node.Attributes.GetNamedItem("ver").Value)
             Next
             nList = doc.SelectNodes("/client/cost")
+            ReDim myCostData(nList.Count - 1)
             For Each node In nList
                 myCostData(i).cost_id = CInt(node.ChildNodes.Item(0).InnerText)
                 myCostData(i).cost_name = node.ChildNodes.Item(1).InnerText
@@ -203,6 +204,7 @@ Module modXML
             Next
             i = 0
             nList = doc.SelectNodes("/client/tax")
+            ReDim myTaxData(nList.Count - 1)
             frmMain.TSStatus.Text = StatusBarMessage(2)
             For Each node In nList
                 myTaxData(i).tax_id = CInt(node.ChildNodes.Item(0).InnerText)

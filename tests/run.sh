@@ -1,0 +1,7 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono and Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/IXLETEC.Tests.vbproj -nologo -v q
+cd tests/bin/Debug/net48
+MONO_IOMAP=all xvfb-run -a mono xunit.console.exe IXLETEC.Tests.dll
