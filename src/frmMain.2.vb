@@ -77,7 +77,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub cmdPnlLoginLG_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdPnlLoginLG_Click(sender As System.Object, e As System.EventArgs) Handles cmdPnlLoginLG.Click
         Dim strTranDate As String
         Dim strTranType As String
         Dim loopCounter As Integer
@@ -230,7 +230,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub linkVAUrl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub linkVAUrl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkVAUrl.LinkClicked
         ' The link is marked visited even when the address is rejected and no browser opens.
         e.Link.Visited = True
         Dim vaUri As Uri = GetWebUri(myVAData.va_url)

@@ -7,7 +7,7 @@ Partial Public Class frmMain
     ''' Shows the pilot profile, airline header, recent transactions and news, and hides the
     ''' schedule, upload and flight-select panels.
     ''' </summary>
-    Private Sub cmdPilotInfo_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPilotInfo_Click(sender As Object, e As EventArgs) Handles cmdPilotInfo.Click
         pnlUpload.Visible = False
         pnlSchedule.Visible = False
         pnlSelectFlight.Visible = False
@@ -176,7 +176,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Shows the flight schedule grid, loading the schedule on the first visit only.
     ''' </summary>
-    Private Sub cmdTimetable_Click(sender As Object, e As EventArgs)
+    Private Sub cmdTimetable_Click(sender As Object, e As EventArgs) Handles cmdTimetable.Click
         Cursor = Cursors.WaitCursor
         pnlPilotNews.Visible = False
         pnlUpload.Visible = False
@@ -252,7 +252,7 @@ Partial Public Class frmMain
     ''' whichever changed last decides what is listed. If the schedule was never loaded, the grid is
     ''' left empty.
     ''' </summary>
-    Private Sub cbxHub_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbxHub_CheckedChanged(sender As Object, e As EventArgs) Handles cbxHub.CheckedChanged
         Dim hub As String = myPilotData.pilot_hubicao
         Cursor = Cursors.WaitCursor
         Try
@@ -293,7 +293,7 @@ Partial Public Class frmMain
     ''' Lists only flights whose departure ICAO equals the pilot's current location, so pilot_lo
     ''' must use the same code form as deicao.
     ''' </summary>
-    Private Sub cbxLocation_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbxLocation_CheckedChanged(sender As Object, e As EventArgs) Handles cbxLocation.CheckedChanged
         Dim location As String = myPilotData.pilot_lo
         Cursor = Cursors.WaitCursor
         Try
@@ -330,7 +330,7 @@ Partial Public Class frmMain
     ''' Fills the detail labels for the clicked schedule row. Column 0 holds schid, as added by
     ''' every grid builder in this form, and the lookup matches on it.
     ''' </summary>
-    Private Sub DGVRoutes_Click(sender As Object, e As EventArgs)
+    Private Sub DGVRoutes_Click(sender As Object, e As EventArgs) Handles DGVRoutes.Click
         Try
             Dim i, num As Integer
 

@@ -383,7 +383,7 @@ Partial Public Class frmMain
     ''' Fills DGVRoutes with schedule rows whose airports exactly equal the entered codes. Either
     ''' box may be blank to filter on the other one only.
     ''' </summary>
-    Private Sub cmdFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFilter.Click
 
         Dim myErrorLogger As ErrorLogger
 

@@ -2,6 +2,8 @@ Imports System.Collections.Concurrent
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The program's forms live on one thread, as in the program; every test runs its steps there.
 ''' </summary>

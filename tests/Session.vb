@@ -1,0 +1,56 @@
+Imports System.IO
+Imports System.Net
+Imports System.Reflection
+
+''' <summary>
+''' Each test starts the airline service stand-in afresh (its records as shipped) and a new session
+''' of the program: a new main form, shown, with no pilot data loaded.
+''' </summary>
+Module Session
+    Private service As Process
+    Private port As Integer = 8700
+
+    Public Sub StartService()
+        StopService()
+        port += 1
+        service = Process.Start(New ProcessStartInfo("mono", "SkyLedger.exe " & port) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
+        service.StandardOutput.ReadLine()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() StopService()
+    End Sub
+
+    Private Sub StopService()
+        If service IsNot Nothing AndAlso Not service.HasExited Then service.Kill() : service.WaitForExit()
+    End Sub
+
+    Public Function NewForm() As IXLETEC.frmMain
+        IXLETEC.FSUIPC_Close()
+        IXLETEC.My.MyProject.Forms.frmMain = Nothing
+        Array.Clear(IXLETEC.myData, 0, IXLETEC.myData.Length)
+        Dim main As IXLETEC.frmMain = IXLETEC.My.MyProject.Forms.frmMain
+        main.Show()
+        Return main
+    End Function
+
+    Public Function LogIn(user As String, password As String) As IXLETEC.frmMain
+        StartService()
+        Dim main As IXLETEC.frmMain = NewForm()
+        main.txtPnlLoginUN.Text = user
+        main.txtPnlLoginPW.Text = password
+        main.cmdPnlLoginLG.PerformClick()
+        Return main
+    End Function
+
+    ''' <summary>Selects the grid's row whose first cell holds the id, then clicks the grid.</summary>
+    Public Sub ClickRow(grid As DataGridView, id As Integer)
+        For Each row As DataGridViewRow In grid.Rows
+            If CInt(row.Cells(0).Value) = id Then grid.CurrentCell = row.Cells(0) : row.Selected = True
+        Next
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
+    Public Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+End Module
