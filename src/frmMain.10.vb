@@ -6,6 +6,14 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' "Cancel This Flight" on the weights page: as Cancel on the preflight page, and the weights stop.
+    ''' </summary>
+    Private Sub cmdCancelReadyFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelReadyFlight.Click
+        tmrPreFlight.Enabled = False
+        cmdCancelPreflight_Click(sender, e)
+    End Sub
+
+    ''' <summary>
     ''' Stops the flight timers and the simulator link, then closes the program; the settings are
     ''' saved on exit.
     ''' </summary>

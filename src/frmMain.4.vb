@@ -15,7 +15,7 @@ Partial Public Class frmMain
     ''' fetched only while their myData flags are False; later clicks reuse the arrays already in
     ''' memory.
     ''' </summary>
-    Private Sub cmdNewFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNewFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNewFlight.Click
 
         Dim CTemp As Integer
         Dim ATemp As Integer
@@ -500,7 +500,7 @@ Partial Public Class frmMain
     ''' Every case clears the flight detail labels and hides cmdJumpseat. Only index 3 shows
     ''' gbAllRoutes.
     ''' </summary>
-    Private Sub tcSelectFlight_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs)
+    Private Sub tcSelectFlight_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles tcSelectFlight.Selecting
 
         Select Case tcSelectFlight.SelectedIndex
             Case 0

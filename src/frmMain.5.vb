@@ -10,7 +10,7 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "user Select A Flight"
-    Private Sub cmdFilterAllFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFilterAllFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFilterAllFlights.Click
         Cursor = Cursors.WaitCursor
         DGVAllFlights.Rows.Clear()
         ClearSelectedFlightLabels()
@@ -69,7 +69,7 @@ Partial Public Class frmMain
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub DGVLocationFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGVLocationFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGVLocationFlights.Click
         Try
             If HasDispatched = True Then
                 If myVAData.op_disp_frst = 1 Then
@@ -133,7 +133,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DGVBookedFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGVBookedFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGVBookedFlights.Click
         Try
             If HasDispatched = True Then
                 If myVAData.op_disp_frst = 1 Then
@@ -187,7 +187,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DGVDispatchedFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGVDispatchedFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGVDispatchedFlights.Click
         ' This handler has no op_disp_frst check, so dispatched flights can always be selected.
         Try
             If HasDispatched = True Then
@@ -231,7 +231,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DGVAllFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DGVAllFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGVAllFlights.Click
         Try
             If HasDispatched = True Then
                 If myVAData.op_disp_frst = 1 Then
@@ -343,7 +343,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdContinueFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdContinueFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdContinueFlight.Click
         Cursor = Cursors.WaitCursor
         ClearPreFlightLabels()
 

@@ -50,7 +50,54 @@ Module Session
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs a timer's Tick handler once, as the timer would.</summary>
+    Public Sub Tick(timer As Timer)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Answers the message boxes that open while the action runs, in turn.</summary>
+    Public Sub Answering(answers As DialogResult(), action As Action)
+        Dim pending As New Queue(Of DialogResult)(answers)
+        Dim answered As New List(Of Form)
+        Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If TypeOf f IsNot IXLETEC.frmMain AndAlso Not answered.Contains(f) AndAlso pending.Count > 0 Then
+                                            answered.Add(f)
+                                            f.DialogResult = pending.Dequeue()
+                                        End If
+                                    Next
+                                End Sub
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Assert.Empty(pending)
+    End Sub
+
     Public Function Column(grid As DataGridView, index As Integer) As String()
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+End Module
+
+Module Flights
+    ''' <summary>Logs in, picks the flight from the location list and continues to the preflight page.</summary>
+    Public Function Preflight(user As String, password As String, schid As Integer) As IXLETEC.frmMain
+        Dim main As IXLETEC.frmMain = LogIn(user, password)
+        main.cmdNewFlight.PerformClick()
+        ClickRow(main.DGVLocationFlights, schid)
+        main.cmdContinueFlight.PerformClick()
+        main.tmrOpenFSUIPC.Enabled = False
+        Return main
+    End Function
+
+    ''' <summary>As Preflight, with the sample simulator found, ready and at the airport.</summary>
+    Public Function ReadyToStart(user As String, password As String, schid As Integer) As IXLETEC.frmMain
+        Dim main As IXLETEC.frmMain = Preflight(user, password, schid)
+        Sim.Start()
+        Tick(main.tmrOpenFSUIPC)
+        Tick(main.tmrCheckRdy)
+        Return main
     End Function
 End Module

@@ -3,6 +3,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsLoginPanelWithRememberedUser()
         UI.Run(Sub()
+                   IXLETEC.My.MyProject.Forms.frmMain = Nothing
                    IXLETEC.My.MySettings.Default.RememberMe = 1
                    IXLETEC.My.MySettings.Default.SavedUser = "jdoe"
                    Dim loginShown As Boolean, user As String = Nothing
