@@ -386,23 +386,8 @@ Partial Public Class frmMain
 
                         ' If the weather cannot be fetched, the weather box is left as
                         ' ClearPreFlightLabels left it, and the preflight continues.
-                        If GrabWeather(.deicao, 0) = True Then
-                            txtPFDeWeather.Text = DeWeather(0) & vbNewLine & vbNewLine
-                            Dim myWeather() As String = Split(DeWeather(1), "|")
-                            For i2 As Integer = 0 To UBound(myWeather) - 1
-                                ' ";" is replaced by Chr(176), the degree sign.
-                                myWeather(i2) = myWeather(i2).Replace(";", Chr(176))
-                                txtPFDeWeather.Text = txtPFDeWeather.Text & myWeather(i2) & vbNewLine
-                            Next
-                        End If
-                        If GrabWeather(.aricao, 1) = True Then
-                            txtPFArWeather.Text = ArWeather(0) & vbNewLine & vbNewLine
-                            Dim myWeather2() As String = Split(ArWeather(1), "|")
-                            For i2 As Integer = 0 To UBound(myWeather2) - 1
-                                myWeather2(i2) = myWeather2(i2).Replace(";", Chr(176))
-                                txtPFArWeather.Text = txtPFArWeather.Text & myWeather2(i2) & vbNewLine
-                            Next
-                        End If
+                        If GrabWeather(.deicao, 0) = True Then txtPFDeWeather.Text = WeatherText(DeWeather)
+                        If GrabWeather(.aricao, 1) = True Then txtPFArWeather.Text = WeatherText(ArWeather)
                         ' The departure coordinates are stored here for the later location check
                         ' while waiting for the sim.
                         ChkLat = .delat

@@ -91,7 +91,7 @@ Partial Public Class frmMain
                                 Case 0
                                     myFlight.landweather = "Clear"
                                 Case 1
-                                    myFlight.toweather = "Light " & myFlight.landweather
+                                    myFlight.landweather = "Light " & myFlight.landweather
                                     ' Each scoring event appends one comma-terminated entry to
                                     ' penalty_disc, penalty_type, penalty_rating and penalty_maint
                                     ' together. The four lists must stay the same length, and a
@@ -103,28 +103,28 @@ Partial Public Class frmMain
                                     myFlight.penalty_maint = myFlight.penalty_maint & "0,"
                                     myFlight.pilot_rating = myFlight.pilot_rating + 5
                                 Case 2
-                                    myFlight.toweather = "Light To Moderate " & myFlight.landweather
+                                    myFlight.landweather = "Light To Moderate " & myFlight.landweather
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers are pleased for a good arrival in bad weather,"
                                     myFlight.penalty_type = myFlight.penalty_type & "0,"
                                     myFlight.penalty_rating = myFlight.penalty_rating & "5,"
                                     myFlight.penalty_maint = myFlight.penalty_maint & "0,"
                                     myFlight.pilot_rating = myFlight.pilot_rating + 5
                                 Case 3
-                                    myFlight.toweather = "Moderate " & myFlight.landweather
+                                    myFlight.landweather = "Moderate " & myFlight.landweather
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers are pleased for a good arrival in bad weather,"
                                     myFlight.penalty_type = myFlight.penalty_type & "0,"
                                     myFlight.penalty_rating = myFlight.penalty_rating & "5,"
                                     myFlight.penalty_maint = myFlight.penalty_maint & "0,"
                                     myFlight.pilot_rating = myFlight.pilot_rating + 5
                                 Case 4
-                                    myFlight.toweather = "Moderate To Heavy " & myFlight.landweather
+                                    myFlight.landweather = "Moderate To Heavy " & myFlight.landweather
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers are pleased for a good arrival in bad weather,"
                                     myFlight.penalty_type = myFlight.penalty_type & "0,"
                                     myFlight.penalty_rating = myFlight.penalty_rating & "5,"
                                     myFlight.penalty_maint = myFlight.penalty_maint & "0,"
                                     myFlight.pilot_rating = myFlight.pilot_rating + 5
                                 Case 5
-                                    myFlight.toweather = "Heavy " & myFlight.landweather
+                                    myFlight.landweather = "Heavy " & myFlight.landweather
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers are pleased for a good arrival in bad weather,"
                                     myFlight.penalty_type = myFlight.penalty_type & "0,"
                                     myFlight.penalty_rating = myFlight.penalty_rating & "5,"
@@ -286,10 +286,10 @@ Partial Public Class frmMain
                             ' The penalty is charged once, then BankCheck blocks further charges
                             ' until the counter block below clears it. BCnt is raised here and
                             ' again in the counter block on the same tick. As a result, a bank
-                            ' held beyond 40 degrees is charged once every 60 ticks. A sch_type
-                            ' other than SP or SC charges nothing and never sets the latch.
+                            ' held beyond 40 degrees is charged once every 60 ticks. A flight type
+                            ' (f_type) other than SP or SC charges nothing and never sets the latch.
                             If BankCheck = False Then
-                                Select Case myFlight.sch_type
+                                Select Case myFlight.f_type
                                     Case "SP"
                                         myFlight.penalty_disc = myFlight.penalty_disc & "Passengers were annoyed and scared at your excessive bank angle during flight,"
                                         myFlight.penalty_type = myFlight.penalty_type & "1,"
@@ -321,7 +321,7 @@ Partial Public Class frmMain
                         ' in one direction also blocks a charge in the other until the latch
                         ' clears.
                         If PitchCheck = False Then
-                            Select Case myFlight.sch_type
+                            Select Case myFlight.f_type
                                 Case "SP"
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers were frightened by your excessive dive,"
                                     myFlight.penalty_type = myFlight.penalty_type & "1,"
@@ -346,7 +346,7 @@ Partial Public Class frmMain
 
                     If mySimData.sim_pitch < -40 Then
                         If PitchCheck = False Then
-                            Select Case myFlight.sch_type
+                            Select Case myFlight.f_type
                                 Case "SP"
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers were frightened by your excessive climb,"
                                     myFlight.penalty_type = myFlight.penalty_type & "1,"
@@ -372,7 +372,7 @@ Partial Public Class frmMain
                     'Verify G Forces
                     If Convert.ToDouble(mySimData.sim_gforce) > 2 Or mySimData.sim_gforce < 0 Then
                         If GForceCheck = False Then
-                            Select Case myFlight.sch_type
+                            Select Case myFlight.f_type
                                 Case "SP"
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Passengers were frightened by your excessive G Forces,"
                                     myFlight.penalty_type = myFlight.penalty_type & "1,"

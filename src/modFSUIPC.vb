@@ -481,17 +481,15 @@ Module modFSUIPC
                             Return True
                         End If
                     Case 1
-                        ' True as soon as any one of the counted engines reads 0, not only when
-                        ' every one of them does.
-                        If engone.Value = 0 OrElse engtwo.Value = 0 Then
+                        If engone.Value = 0 AndAlso engtwo.Value = 0 Then
                             Return True
                         End If
                     Case 2
-                        If engone.Value = 0 OrElse engtwo.Value = 0 OrElse engthree.Value = 0 Then
+                        If engone.Value = 0 AndAlso engtwo.Value = 0 AndAlso engthree.Value = 0 Then
                             Return True
                         End If
                     Case 3
-                        If engone.Value = 0 OrElse engtwo.Value = 0 OrElse engthree.Value = 0 OrElse engfour.Value = 0 Then
+                        If engone.Value = 0 AndAlso engtwo.Value = 0 AndAlso engthree.Value = 0 AndAlso engfour.Value = 0 Then
                             Return True
                         End If
                 End Select
