@@ -128,4 +128,45 @@ Partial Public Class frmMain
         Return text
     End Function
 
+    Private Sub cmdViewLogs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdViewLogs.Click
+        cmdPilotLogbook_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Uploads the flights; closing the log then refreshes the pilot's data.
+    ''' </summary>
+    Private Sub cmdUploadFlights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUploadFlights.Click
+        If UploadMainXML(0) = True Then
+            FlightsUploaded = True
+            cmdPilotLogbook_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub cmdCloseOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCloseOptions.Click
+        My.Settings.SavedBlocks = If(rbBlockFSZuluTime.Checked, 2, If(rbBlockFSLocal.Checked, 1, 0))
+        My.Settings.SavedRadioStatus = If(rbRadioEnabled.Checked, 1, 0)
+        My.Settings.SavedRadioFreq = txtCOMM2.Text
+        My.Settings.SavedRadioVol = tbVolume.Value
+        My.Settings.Save()
+        pnlOptions.Visible = False
+    End Sub
+
+    Private Sub tbVolume_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbVolume.Scroll
+        mpRadio.settings.volume = tbVolume.Value
+        CurrentVol = tbVolume.Value
+    End Sub
+
+    ''' <summary>
+    ''' MUTE: the radio goes silent, remembering its volume; clicked again, the volume comes back.
+    ''' </summary>
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+        If mpRadio.settings.volume > 0 Then
+            CurrentVol = mpRadio.settings.volume
+            mpRadio.settings.volume = 0
+        Else
+            mpRadio.settings.volume = CurrentVol
+        End If
+        tbVolume.Value = mpRadio.settings.volume
+    End Sub
+
 End Class

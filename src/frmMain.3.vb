@@ -163,7 +163,7 @@ Partial Public Class frmMain
     ''' Opens the flight log list in the upload panel. Nothing changes when ListAllLogs returns
     ''' False.
     ''' </summary>
-    Private Sub cmdPilotLogbook_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPilotLogbook_Click(sender As Object, e As EventArgs) Handles cmdPilotLogbook.Click
         If ListAllLogs() = True Then
             wbLogs.Navigate(Application.StartupPath & "\Flights\view_flights.htm")
             lbl_UploadTab.Text = "Viewing Flight Log List"

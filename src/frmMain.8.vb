@@ -391,7 +391,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub cmdClientOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdClientOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClientOptions.Click
 
         pnlUpload.Visible = False
         pnlOptions.Visible = True

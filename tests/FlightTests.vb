@@ -3,34 +3,6 @@ Imports System.Xml
 
 Public Class FlightTests
 
-    ''' <summary>From the weights page: engines off, engines on (block out), taxi, lift-off at 150 kt, past 35 ft at 160 kt.</summary>
-    Private Shared Function Airborne() As IXLETEC.frmMain
-        Dim main As IXLETEC.frmMain = ReadyToStart("jdoe", "pilot123", 11)
-        main.cmdStartFlight.PerformClick()
-        main.cmdFlightReady.PerformClick()
-        Tick(main.tmrCheckEng)
-        Tick(main.tmrCheckEng)
-        Sim.SetValue("0894", "1")
-        Sim.SetValue("092C", "1")
-        Tick(main.tmrCheckEng)
-        Tick(main.tmrBeforeTakeoff)
-        Sim.SetValue("0366", "0")
-        Sim.SetValue("02B8", CStr(150 * 128))
-        Tick(main.tmrBeforeTakeoff)
-        Sim.SetValue("31E4", CStr(15 * 65536))
-        Sim.SetValue("02B8", CStr(160 * 128))
-        Tick(main.tmrBeforeTakeoff)
-        Return main
-    End Function
-
-    ''' <summary>On the ground at 10 kt: touchdown, then taxi in.</summary>
-    Private Shared Sub Land(main As IXLETEC.frmMain)
-        Sim.SetValue("0366", "1")
-        Sim.SetValue("31E4", "0")
-        Sim.SetValue("02B4", CStr(5 * 65536))
-        Tick(main.tmrTrackFlight)
-    End Sub
-
     <Fact>
     Public Sub WholeFlightEndsWithReportAndSignedFlightFile()
         UI.Run(Sub()

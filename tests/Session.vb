@@ -47,12 +47,16 @@ Module Session
         For Each row As DataGridViewRow In grid.Rows
             If CInt(row.Cells(0).Value) = id Then grid.CurrentCell = row.Cells(0) : row.Selected = True
         Next
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        Raise(grid, "Click")
     End Sub
 
-    ''' <summary>Runs a timer's Tick handler once, as the timer would.</summary>
+    ''' <summary>Raises the control's or timer's event as the user or the timer would.</summary>
+    Public Sub Raise(target As Object, eventName As String)
+        target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     Public Sub Tick(timer As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        Raise(timer, "Tick")
     End Sub
 
     ''' <summary>Answers the message boxes that open while the action runs, in turn.</summary>
@@ -100,4 +104,34 @@ Module Flights
         Tick(main.tmrCheckRdy)
         Return main
     End Function
+
+    ''' <summary>From the weights page: engines off, engines on (block out), taxi, lift-off at 150 kt, past 35 ft at 160 kt.</summary>
+    Public Function Airborne() As IXLETEC.frmMain
+        Dim main As IXLETEC.frmMain = ReadyToStart("jdoe", "pilot123", 11)
+        main.cmdStartFlight.PerformClick()
+        main.cmdFlightReady.PerformClick()
+        Tick(main.tmrCheckEng)
+        Tick(main.tmrCheckEng)
+        Sim.SetValue("0894", "1")
+        Sim.SetValue("092C", "1")
+        Tick(main.tmrCheckEng)
+        Tick(main.tmrBeforeTakeoff)
+        Sim.SetValue("0366", "0")
+        Sim.SetValue("02B8", CStr(150 * 128))
+        Tick(main.tmrBeforeTakeoff)
+        Sim.SetValue("31E4", CStr(15 * 65536))
+        Sim.SetValue("02B8", CStr(160 * 128))
+        Tick(main.tmrBeforeTakeoff)
+        Return main
+    End Function
+
+    ''' <summary>A tick on short final at 140 kt, then on the ground at 10 kt: touchdown and taxi in.</summary>
+    Public Sub Land(main As IXLETEC.frmMain)
+        Sim.SetValue("02B4", CStr(72 * 65536))
+        Tick(main.tmrTrackFlight)
+        Sim.SetValue("0366", "1")
+        Sim.SetValue("31E4", "0")
+        Sim.SetValue("02B4", CStr(5 * 65536))
+        Tick(main.tmrTrackFlight)
+    End Sub
 End Module

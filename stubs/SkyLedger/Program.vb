@@ -9,6 +9,7 @@ Imports System.Globalization
 Imports System.IO
 Imports System.Net
 Imports System.Text
+Imports System.Text.RegularExpressions
 Imports System.Web
 Imports System.Xml
 
@@ -38,10 +39,14 @@ Module Program
                 ctx.Response.StatusCode = 500
                 answer = ex.Message
             End Try
-            Dim bytes As Byte() = Encoding.UTF8.GetBytes(answer)
-            ctx.Response.ContentType = If(answer.StartsWith("<html"), "text/html", "text/xml")
-            ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
-            ctx.Response.Close()
+            Try
+                Dim bytes As Byte() = Encoding.UTF8.GetBytes(answer)
+                ctx.Response.ContentType = If(answer.StartsWith("<html"), "text/html", "text/xml")
+                ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                ctx.Response.Close()
+            Catch ex As IOException
+                ' the client went away without reading the answer (the upload does so)
+            End Try
         Loop
     End Sub
 
@@ -136,7 +141,8 @@ Module Program
         Dim boundary As String = contentType.Substring(contentType.IndexOf("boundary=") + 9)
         Dim nameAt As Integer = body.IndexOf("filename=""") + 10
         Dim fileName As String = body.Substring(nameAt, body.IndexOf(""""c, nameAt) - nameAt)
-        Dim start As Integer = body.IndexOf(vbCrLf & vbCrLf, nameAt) + 4
+        Dim blankLine As Match = Regex.Match(body.Substring(nameAt), "\r?\n\r?\n")
+        Dim start As Integer = nameAt + blankLine.Index + blankLine.Length
         Dim content As String = Encoding.UTF8.GetString(Encoding.GetEncoding(28591).GetBytes(body.Substring(start, body.LastIndexOf(vbCrLf & "--" & boundary) - start)))
         uploads(fileName) = content
         If content.Contains("<flightdata>") Then
