@@ -11,13 +11,13 @@ Module Session
     Private port As Integer = 8700
 
     Public Sub StartService()
+        If service Is Nothing Then AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() StopService()
         StopService()
         port += 1
         service = Process.Start(New ProcessStartInfo("mono", "SkyLedger.exe " & port) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
         service.StandardOutput.ReadLine()
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() StopService()
     End Sub
 
     Private Sub StopService()
