@@ -144,7 +144,7 @@ Partial Public Class frmMain
                 lblPilotPassengers.Text = myPilotData.pilot_passengers
                 lblPilotCargo.Text = myPilotData.pilot_cargo.ToString("N")
 
-                lblAccountBalance.Text = "v$ " & myPilotData.pilot_ab.ToString("C")
+                lblAccountBalance.Text = "v" & myPilotData.pilot_ab.ToString("C")
 
                 myData(0) = True 'MAIN-DATA multi-use trigger (login = 0) : (myVAData = 1) : (myScheduleData = 2)
             End If

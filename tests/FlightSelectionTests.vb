@@ -6,6 +6,7 @@ Public Class FlightSelectionTests
                    Dim main As IXLETEC.frmMain = LogIn("jdoe", "pilot123")
                    main.cmdNewFlight.PerformClick()
                    Assert.Equal({"11", "12"}, Column(main.DGVLocationFlights, 0))
+                   Assert.Equal({"11", "12", "13", "14"}, Column(main.DGVAllFlights, 0))
                    IXLETEC.myVAData.op_lock_flts = 0
                    IXLETEC.mySchedule(1).avail = "-------"
                    main.cmdNewFlight.PerformClick()
@@ -69,7 +70,7 @@ Public Class FlightSelectionTests
                    ClickRow(main.DGVLocationFlights, 11)
                    Answering({DialogResult.Yes, DialogResult.OK}, Sub() main.cmdJumpseat.PerformClick())
                    Assert.Equal("KBOS", main.lblPilotLocation.Text)
-                   Assert.EndsWith("$2,050.00", main.lblAccountBalance.Text)
+                   Assert.Equal("v$2,050.00", main.lblAccountBalance.Text)
                End Sub)
     End Sub
 
