@@ -228,10 +228,10 @@ Module modFSUIPC
         'watch for errors
         Try
             FSUIPCConnection.Process()
+            FSUIPCConnection.Process("engines")
 
-            ' The raw value is scaled by 3.3, so 1000 gives 3300. Radio altitude and vertical
-            ' speed below use 3.28084 instead.
-            mySimData.sim_altitude = CInt(Math.Round((altitude.Value) * 3.3, 0))
+            ' Metres to feet, as radio altitude and vertical speed below: 1000 gives 3281.
+            mySimData.sim_altitude = CInt(Math.Round((altitude.Value) * 3.28084, 0))
             'Longitude and Latitude
             mySimData.sim_latitude = CDbl(latitude.Value * 90D / (10001750D * 65536D * 65536D))
             ' 65536^4 is 2^64, so a raw 2^62 gives 90 degrees and a negative raw value gives a
@@ -254,19 +254,20 @@ Module modFSUIPC
             ' degrees. A raw 2^30 gives 90.
             mySimData.sim_hdg = CInt(Math.Round(heading.Value * 360D / 4294967296D, 0))
 
-            ' A negative reading is only wrapped into 0..360, and only a non-negative reading has
-            ' the variation subtracted.
+            ' A negative reading is wrapped into 0..360, then every reading has the variation
+            ' subtracted.
             If mySimData.sim_hdg < 0 Then
                 mySimData.sim_hdg = mySimData.sim_hdg + 360
-            Else
-                ' CInt rounds the Double difference to the nearest whole degree, with halves going
-                ' to the even number.
-                mySimData.sim_hdg = CInt(mySimData.sim_hdg - magv)
             End If
-            ' Subtracting a positive variation can push a small heading below zero, e.g. 3 - 5 =
-            ' -2, which wraps to 358.
+            ' CInt rounds the Double difference to the nearest whole degree, with halves going
+            ' to the even number.
+            mySimData.sim_hdg = CInt(mySimData.sim_hdg - magv)
+            ' Subtracting the variation can push the heading out of 0..360, e.g. 3 - 5 = -2, which
+            ' wraps to 358, or 358 + 5 = 363, which wraps to 3.
             If mySimData.sim_hdg < 0 Then
                 mySimData.sim_hdg = mySimData.sim_hdg + 360
+            ElseIf mySimData.sim_hdg > 360 Then
+                mySimData.sim_hdg = mySimData.sim_hdg - 360
             End If
             ' Only readings strictly between the Short limits are used. At -32768 or 32767, sim_vs
             ' keeps its previous value.
@@ -336,8 +337,7 @@ Module modFSUIPC
                 mySimData.sim_ztime = fszhr.Value & ":" & fszmin.Value
             End If
 
-            ' comm is in the "engines" group, so the plain Process call above does not refresh it;
-            ' this string is built from the value read by the last CheckEngines_Process. The hex
+            ' comm is in the "engines" group, read by the second Process call above. The hex
             ' digits are not zero-padded, so a raw &H800 gives "800", fails the length test and is
             ' reported as "0".
             mySimData.sim_comm = comm.Value.ToString("X")

@@ -156,15 +156,15 @@ Module modHTTP
             regXML = regXML & CStr(myFlight.hub_id)
             mXMLString = mXMLString & "<hubid>" & CStr(myFlight.hub_id) & "</hubid>"
             regXML = regXML & myFlight.flightnum
-            mXMLString = mXMLString & "<fltnum>" & myFlight.flightnum & "</fltnum>"
+            mXMLString = mXMLString & "<fltnum>" & HtmlEncode(myFlight.flightnum) & "</fltnum>"
             regXML = regXML & myPilotData.pilot_an
-            mXMLString = mXMLString & "<acctnum>" & myPilotData.pilot_an & "</acctnum>"
+            mXMLString = mXMLString & "<acctnum>" & HtmlEncode(myPilotData.pilot_an) & "</acctnum>"
             regXML = regXML & myPilotData.pilot_cs
-            mXMLString = mXMLString & "<callsign>" & myPilotData.pilot_cs & "</callsign>"
+            mXMLString = mXMLString & "<callsign>" & HtmlEncode(myPilotData.pilot_cs) & "</callsign>"
             regXML = regXML & myFlight.acicao
-            mXMLString = mXMLString & "<acicao>" & myFlight.acicao & "</acicao>"
+            mXMLString = mXMLString & "<acicao>" & HtmlEncode(myFlight.acicao) & "</acicao>"
             regXML = regXML & myFlight.acname
-            mXMLString = mXMLString & "<acname>" & myFlight.acname & "</acname>"
+            mXMLString = mXMLString & "<acname>" & HtmlEncode(myFlight.acname) & "</acname>"
             tempstring = Replace(myFlight.acflown, "!", "")
             tempstring = Replace(tempstring, "@", "")
             tempstring = Replace(tempstring, "#", "")
@@ -174,28 +174,28 @@ Module modHTTP
             tempstring = Replace(tempstring, "&", "")
             tempstring = Replace(tempstring, "*", "")
             regXML = regXML & tempstring
-            mXMLString = mXMLString & "<acflown>" & tempstring & "</acflown>"
+            mXMLString = mXMLString & "<acflown>" & HtmlEncode(tempstring) & "</acflown>"
             regXML = regXML & myFlight.deicao
-            mXMLString = mXMLString & "<deicao>" & myFlight.deicao & "</deicao>"
+            mXMLString = mXMLString & "<deicao>" & HtmlEncode(myFlight.deicao) & "</deicao>"
             regXML = regXML & myFlight.dename
-            mXMLString = mXMLString & "<dename>" & myFlight.dename & "</dename>"
+            mXMLString = mXMLString & "<dename>" & HtmlEncode(myFlight.dename) & "</dename>"
             If myFlight.detime = "" Then
                 regXML = regXML & "NA"
                 mXMLString = mXMLString & "<detime>NA</detime>"
             Else
                 regXML = regXML & myFlight.detime
-                mXMLString = mXMLString & "<detime>" & myFlight.detime & "</detime>"
+                mXMLString = mXMLString & "<detime>" & HtmlEncode(myFlight.detime) & "</detime>"
             End If
             regXML = regXML & myFlight.aricao
-            mXMLString = mXMLString & "<aricao>" & myFlight.aricao & "</aricao>"
+            mXMLString = mXMLString & "<aricao>" & HtmlEncode(myFlight.aricao) & "</aricao>"
             regXML = regXML & myFlight.arname
-            mXMLString = mXMLString & "<arname>" & myFlight.arname & "</arname>"
+            mXMLString = mXMLString & "<arname>" & HtmlEncode(myFlight.arname) & "</arname>"
             If myFlight.artime = "" Then
                 regXML = regXML & "NA"
                 mXMLString = mXMLString & "<artime>NA</artime>"
             Else
                 regXML = regXML & myFlight.artime
-                mXMLString = mXMLString & "<artime>" & myFlight.artime & "</artime>"
+                mXMLString = mXMLString & "<artime>" & HtmlEncode(myFlight.artime) & "</artime>"
             End If
             regXML = regXML & myFlight.block_out
             mXMLString = mXMLString & "<blockout>" & myFlight.block_out & "</blockout>"
@@ -231,7 +231,7 @@ Module modHTTP
             mXMLString = mXMLString & "<fdate>" & dstring & "</fdate>"
             tempvar = Split(myFlight.sch_type, "-")
             regXML = regXML & tempvar(0)
-            mXMLString = mXMLString & "<stype>" & tempvar(0) & "</stype>"
+            mXMLString = mXMLString & "<stype>" & HtmlEncode(tempvar(0)) & "</stype>"
             regXML = regXML & CStr(myFlight.labor)
             mXMLString = mXMLString & "<labor>" & CStr(myFlight.labor) & "</labor>"
             regXML = regXML & CStr(myFlight.airframe)
@@ -333,7 +333,7 @@ Module modHTTP
             If Not System.IO.Directory.Exists(Application.StartupPath & "\Complete\") Then
                 System.IO.Directory.CreateDirectory(Application.StartupPath & "\Complete\")
             End If
-            fs = New FileStream(FilePath, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+            fs = New FileStream(FilePath, FileMode.Create, FileAccess.ReadWrite)
             sw = New StreamWriter(fs)
             sw.Close()
             fs.Close()
@@ -425,6 +425,7 @@ Module modHTTP
                     uploadStream.Write(FileBytes, 0, FileBytes.Length)
                     uploadStream.Write(endbytes, 0, endbytes.Length)
                     uploadStream.Close()
+                    request.GetResponse().Close()
                     frmMain.TSStatus.Text = "Flight Log XML Uploaded For: " & filedone3
                     frmMain.Refresh()
                     File.Move(filedone3, filedone)
@@ -463,9 +464,11 @@ Module modHTTP
                     uploadStream.Write(endbytes, 0, endbytes.Length)
                     uploadStream.Close()
                     uploadStream.Dispose()
+                    request.GetResponse().Close()
                     frmMain.TSStatus.Text = "Flight Log HTM Uploaded For: " & filedone3
                     frmMain.Refresh()
                     request.Abort()
+                    req.Remove(0, req.Length)
                     If valid = 1 Then
                         LogString = regXML
                     Else

@@ -12,7 +12,7 @@ Module modXML
             myVAData = New VAData
             myPilotData = New PilotData
             Dim doc As XmlDocument = New XmlDocument
-            doc.Load("http://www.skyledger.example/rio/rio_login_get.php?un=" + user + "&pw=" + pass)
+            doc.Load("http://www.skyledger.example/rio/rio_login_get.php?un=" + Uri.EscapeDataString(user) + "&pw=" + Uri.EscapeDataString(pass))
             Dim nList As XmlNodeList = doc.SelectNodes("/login")
             Dim CheckLogin As Byte
             For Each node In nList
@@ -213,7 +213,10 @@ Module modXML
                 i = (i + 1)
             Next
             frmMain.TSStatus.Text = StatusBarMessage(0)
+            Return True
         Catch ex As Exception
+            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
+            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Tax")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -416,6 +419,7 @@ Module modXML
             Next
         Catch ex As Exception
             Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
+            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Weather")
         End Try
     End Function
 
@@ -480,6 +484,7 @@ Module modXML
             Return True
         Catch ex As Exception
             Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
+            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab De Nav")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -499,6 +504,7 @@ Module modXML
             Return True
         Catch ex As Exception
             Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
+            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Ar Nav")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function

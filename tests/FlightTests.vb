@@ -12,7 +12,13 @@ Public Class FlightTests
                    IXLETEC.MainFltCnt = 4319
                    Sim.SetValue("02B4", CStr(230 * 65536))
                    Sim.SetValue("30C0", "130000")
+                   Sim.SetValue("0574", "1000")
+                   Sim.SetValue("0580", CStr(270 / 360 * 2 ^ 32))
+                   Sim.SetValue("02A0", "1820")
                    Tick(main.tmrTrackFlight)
+                   Assert.Equal("260", main.lbl_Heading.Text)
+                   Assert.StartsWith("3281 ::", main.lbl_Altitude.Text)
+                   IXLETEC.myFlight.arname = "Logan Intl & Seaplane Base"
                    Sim.SetValue("31E4", CStr(100 * 65536))
                    Sim.SetValue("0842", "91")
                    Tick(main.tmrTrackFlight)
@@ -33,7 +39,7 @@ Public Class FlightTests
                        signed &= flight.ChildNodes(i).InnerText
                    Next
                    Assert.Equal(IXLETEC.MD5Encrypt(signed & "VERIFY_SALT_PLACEHOLDER"), flight("verify").InnerText)
-                   Assert.Equal({"1.2", "2800.00", "8000"}, {flight("fhours").InnerText, flight("fuelcost").InnerText, flight("fuelburned").InnerText})
+                   Assert.Equal({"1.2", "2800.00", "8000", "Logan Intl & Seaplane Base"}, {flight("fhours").InnerText, flight("fuelcost").InnerText, flight("fuelburned").InnerText, flight("arname").InnerText})
                    Dim report As String = File.ReadAllText(Path.Combine(folder, "Flights", IXLETEC.PositionID & ".htm"))
                    For Each row As String In {"Block Out Time:", "Block Off Time:", "Block On Time:", "Block In Time:", "[BEGIN DATA ENROUTE]", "[END DATA ENROUTE]",
                                               "VR Speed:</td><td height='19' width='68%'>150<", "V2 Speed:</td><td height='19' width='68%'>160<",

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Net
 
 Public Class LogAndOptionsTests
 
@@ -21,13 +22,30 @@ Public Class LogAndOptionsTests
                    main.cmdViewLogs.PerformClick()
                    Assert.DoesNotContain(IXLETEC.PositionID, listing()(0))
                    Assert.Contains(IXLETEC.PositionID & ".htm'>FLT:SLV100 KJFK To KBOS", listing()(1))
+                   Dim service As IWebProxy = WebRequest.DefaultWebProxy
+                   Dim refusing As New HttpListener
+                   refusing.Prefixes.Add("http://*:8699/")
+                   refusing.Start()
+                   Task.Run(Sub()
+                                Dim ctx As HttpListenerContext = refusing.GetContext()
+                                ctx.Request.InputStream.CopyTo(Stream.Null)
+                                ctx.Response.StatusCode = 500
+                                ctx.Response.Close()
+                            End Sub)
+                   WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:8699")
+                   main.cmdUploadFlights.PerformClick()
+                   refusing.Close()
+                   Assert.False(File.Exists(Path.Combine(folder, "Saved", IXLETEC.PositionID & ".xml")))
+                   WebRequest.DefaultWebProxy = service
+                   File.Copy(Path.Combine(folder, "Complete", IXLETEC.PositionID & ".xml"), Path.Combine(folder, "Complete", "again.xml"))
                    main.cmdUploadFlights.PerformClick()
                    Assert.True(File.Exists(Path.Combine(folder, "Saved", IXLETEC.PositionID & ".xml")))
+                   Assert.True(File.Exists(Path.Combine(folder, "Saved", "again.xml")))
                    Assert.Contains(IXLETEC.PositionID, listing()(0))
                    Assert.DoesNotContain(IXLETEC.PositionID, listing()(1))
                    main.cmdCloseLogs.PerformClick()
                    Assert.False(main.pnlUpload.Visible)
-                   Assert.Equal({"121.7", "46", "KBOS"}, {main.lblPilotTotalHours.Text, main.lblPilotTotalFlights.Text, main.lblPilotLocation.Text})
+                   Assert.Equal({"122.9", "47", "KBOS"}, {main.lblPilotTotalHours.Text, main.lblPilotTotalFlights.Text, main.lblPilotLocation.Text})
                End Sub)
     End Sub
 

@@ -8,6 +8,8 @@ Public Class LoginTests
                    Assert.Equal("John Doe", main.lblPilotName.Text)
                    Assert.Equal("v$2,500.00", main.lblAccountBalance.Text)
                    Assert.Equal({"Monthly interest", "Jumpseat to KBOS", "Pilot pay SLV100"}, Column(main.DGVTransactions, 2))
+                   main = LogIn("asmith", "pilot&456")
+                   Assert.Equal("Anna Smith", main.lblPilotName.Text)
                End Sub)
     End Sub
 

@@ -45,7 +45,7 @@ Module Program
                 ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
                 ctx.Response.Close()
             Catch ex As IOException
-                ' the client went away without reading the answer (the upload does so)
+                ' the client went away without reading the answer
             End Try
         Loop
     End Sub
