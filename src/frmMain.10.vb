@@ -67,7 +67,8 @@ Partial Public Class frmMain
                 Else
                     If VRChk = False Then
                         VRChk = True
-                        myFlight.vr = mySimData.sim_ias
+                        ' sim_tas holds the indicated airspeed (offset 02BC), as the gear and flap entries log it.
+                        myFlight.vr = mySimData.sim_tas
                         Dim strLOTC As String = ""
                         Select Case My.Settings.SavedBlocks
                             Case 0
@@ -96,7 +97,7 @@ Partial Public Class frmMain
                     End If
                     If mySimData.sim_radioalt > 35 Then
                         V2Chk = True
-                        myFlight.v2 = mySimData.sim_ias
+                        myFlight.v2 = mySimData.sim_tas
                         tmrBeforeTakeoff.Enabled = False
                         tmrTrackFlight.Enabled = True
                     End If

@@ -41,7 +41,7 @@ Partial Public Class frmMain
         If My.Settings.RememberMe = 1 Then
             chkRemember.Checked = True
             txtPnlLoginUN.Text = My.Settings.SavedUser
-            txtPnlLoginPW.Text = My.Settings.SavedPass
+            txtPnlLoginPW.Text = System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.SavedPass), Nothing, DataProtectionScope.CurrentUser))
         End If
 
         'check to see if  enable inflight radio was checked
@@ -103,7 +103,7 @@ Partial Public Class frmMain
                 If chkRemember.Checked Then
                     My.Settings.RememberMe = 1
                     My.Settings.SavedUser = txtPnlLoginUN.Text
-                    My.Settings.SavedPass = txtPnlLoginPW.Text
+                    My.Settings.SavedPass = Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPnlLoginPW.Text), Nothing, DataProtectionScope.CurrentUser))
                 Else
                     ' When the box is unchecked, the saved credentials are overwritten with
                     ' "none". Load only restores them when RememberMe is 1.
@@ -131,6 +131,7 @@ Partial Public Class frmMain
                     If MsgBox("Your version of IXLETEC is out of date. Please download the current version from www.skyledger.example. A browser window will now open and direct you to the download page.") Then
                         Process.Start("http://www.skyledger.example/newsite/downloads.php")
                         Application.Exit()
+                        Exit Sub
                     End If
                 End If
 
@@ -177,7 +178,7 @@ Partial Public Class frmMain
 
                     'va 
                     lblVAName.Text = myVAData.va_name 'va name
-                    lblCEOInfo.Text = myPilotData.pilot_fn & " " & myPilotData.pilot_ln & " : " & myPilotData.pilot_rankname
+                    lblCEOInfo.Text = myVAData.va_ceo & " : Chief Executive Officer"
                     linkVAUrl.Text = myVAData.va_url 'va url
                     lblVARating.Text = myVAData.va_rating 'va rating
                     lblTransactionHdr.Text = "Last 10 Account Transactions For " & myPilotData.pilot_an
@@ -217,6 +218,7 @@ Partial Public Class frmMain
                 myData(0) = True
 
             End If
+            TSStatus.Text = StatusBarMessage(4)
         Catch ex As Exception 'log exceptions
             Dim errLogger As New ErrorLogger
             errLogger.WriteToErrorLog(ex.Message, ex.StackTrace,
@@ -225,7 +227,6 @@ Partial Public Class frmMain
 
         End Try
 
-        TSStatus.Text = StatusBarMessage(4)
         Me.Cursor = Cursors.Default
 
     End Sub

@@ -56,7 +56,7 @@ Partial Public Class frmMain
                 WBNews.Navigate("http://www.newsportal.example/rio/rio_news_get.php?id=" & myVAData.va_id)
 
                 lblVAName.Text = myVAData.va_name
-                lblCEOInfo.Text = myPilotData.pilot_fn & " " & myPilotData.pilot_ln & " : " & myPilotData.pilot_rankname
+                lblCEOInfo.Text = myVAData.va_ceo & " : Chief Executive Officer"
                 linkVAUrl.Text = myVAData.va_url
                 lblVARating.Text = myVAData.va_rating
 
@@ -119,6 +119,7 @@ Partial Public Class frmMain
                     End If
 
                     WBNews.Navigate("http://www.newsportal.example/rio/rio_news_get.php?id=" & myVAData.va_id)
+                    myData(0) = True 'MAIN-DATA multi-use trigger (login = 0) : (myVAData = 1) : (myScheduleData = 2)
                 End If
 
                 lblVAName.Text = myVAData.va_name
@@ -145,16 +146,14 @@ Partial Public Class frmMain
                 lblPilotCargo.Text = myPilotData.pilot_cargo.ToString("N")
 
                 lblAccountBalance.Text = "v" & myPilotData.pilot_ab.ToString("C")
-
-                myData(0) = True 'MAIN-DATA multi-use trigger (login = 0) : (myVAData = 1) : (myScheduleData = 2)
             End If
+            TSStatus.Text = StatusBarMessage(4)
         Catch x As Exception
             Dim err As New ErrorLogger()
             err.WriteToErrorLog(x.Message, x.StackTrace, "CMD Pilot Info")
             TSStatus.Text = TSStatus.Text & " !! Errors occured please check error log !!"
         End Try
 
-        TSStatus.Text = StatusBarMessage(4)
         ' This runs whether or not an exception was caught, so the wait cursor is always cleared.
         Cursor = Cursors.Default
     End Sub
@@ -220,7 +219,7 @@ Partial Public Class frmMain
                     Next
                     ' Clearing the first row's selection keeps the click handler from loading
                     ' details the user did not pick.
-                    DGVRoutes.Rows(0).Selected = False
+                    If DGVRoutes.Rows.Count > 0 Then DGVRoutes.Rows(0).Selected = False
                     pnlSchedule.Visible = True
                     TSStatus.Text = StatusBarMessage(7)
                     Cursor = Cursors.Default
@@ -234,7 +233,7 @@ Partial Public Class frmMain
                 For i = 0 To (UBound(mySchedule) - 1)
                     DGVRoutes.Rows.Add(mySchedule(i).schid, mySchedule(i).fltnum, mySchedule(i).deicao, mySchedule(i).aricao, mySchedule(i).acicao & " - " & mySchedule(i).actail, mySchedule(i).etime, mySchedule(i).emiles, mySchedule(i).avail)
                 Next
-                DGVRoutes.Rows(0).Selected = False
+                If DGVRoutes.Rows.Count > 0 Then DGVRoutes.Rows(0).Selected = False
                 pnlSchedule.Visible = True
                 TSStatus.Text = StatusBarMessage(7)
                 Cursor = Cursors.Default
@@ -244,6 +243,7 @@ Partial Public Class frmMain
             Dim err As New ErrorLogger()
             err.WriteToErrorLog(x.Message, x.StackTrace, "CMD Timetable")
             TSStatus.Text = TSStatus.Text & " !! Errors occured please check error log !!"
+            Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class frmMain
                     For i = 0 To (UBound(mySchedule) - 1)
                         DGVRoutes.Rows.Add(mySchedule(i).schid, mySchedule(i).fltnum, mySchedule(i).deicao, mySchedule(i).aricao, mySchedule(i).acicao & " - " & mySchedule(i).actail, mySchedule(i).etime, mySchedule(i).emiles, mySchedule(i).avail)
                     Next
-                    DGVRoutes.Rows(0).Selected = False
+                    If DGVRoutes.Rows.Count > 0 Then DGVRoutes.Rows(0).Selected = False
                     pnlSchedule.Visible = True
                     TSStatus.Text = StatusBarMessage(7)
                 End If
@@ -313,7 +313,7 @@ Partial Public Class frmMain
                     For i = 0 To (UBound(mySchedule) - 1)
                         DGVRoutes.Rows.Add(mySchedule(i).schid, mySchedule(i).fltnum, mySchedule(i).deicao, mySchedule(i).aricao, mySchedule(i).acicao & " - " & mySchedule(i).actail, mySchedule(i).etime, mySchedule(i).emiles, mySchedule(i).avail)
                     Next
-                    DGVRoutes.Rows(0).Selected = False
+                    If DGVRoutes.Rows.Count > 0 Then DGVRoutes.Rows(0).Selected = False
                     pnlSchedule.Visible = True
                     TSStatus.Text = StatusBarMessage(7)
                 End If

@@ -127,19 +127,18 @@ Partial Public Class frmMain
             DayAvail = DayAvail.Substring(DayLocation - 1, 1)
 
             ' InStr gives a position, not a True/False. Each check adds 1 only when its text is
-            ' found at the very start (a match later adds 2 or more, no match adds 0). When all
-            ' five checks match at the start, the sum below is 5.
-            FirstDay = InStr(myLoc, mySchedule(q).deicao)
+            ' found at the very start (a match later or no match adds 0). When all five checks
+            ' match at the start, the sum below is 5.
+            FirstDay = If(InStr(myLoc, mySchedule(q).deicao) = 1, 1, 0)
             CTemp = InStr(DayAvail, DayLoopStr)
-            BTemp = InStr(mySchedule(q).acstat, "AV")
-            ATemp = InStr(mySchedule(q).schstat, "AV")
+            BTemp = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
+            ATemp = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
 
             ' Stops at the first certificate that starts with the aircraft code, leaving
-            ' HasJumpseat at 1. If none does, it keeps the InStr result for the last certificate
-            ' checked.
+            ' HasJumpseat at 1. If none does, it is 0.
             For i = 0 To UBound(myCertAcft)
 
-                HasJumpseat = InStr(myCertAcft(i), mySchedule(q).acicao)
+                HasJumpseat = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
 
                 If HasJumpseat = 1 Then
                     Exit For
@@ -210,12 +209,12 @@ Partial Public Class frmMain
             DayAvail = mySchedule(q).avail.Substring(DayLocation - 1, 1)
 
             CTemp = InStr(DayAvail, DayLoopStr)
-            BTemp = InStr(mySchedule(q).acstat, "AV")
-            ATemp = InStr(mySchedule(q).schstat, "AV")
+            BTemp = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
+            ATemp = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
 
-            For i = 0 To UBound(myCertAcft) - 1
+            For i = 0 To UBound(myCertAcft)
 
-                HasJumpseat = InStr(myCertAcft(i), mySchedule(q).acicao)
+                HasJumpseat = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
 
                 If HasJumpseat = 1 Then
                     Exit For
@@ -360,22 +359,19 @@ Partial Public Class frmMain
             End If
         End If
 
-        ' Rows(0) is read whenever HasDispatched is True. If no dispatched id matched a schedule
-        ' row, the grid is empty and the index throws.
-        If HasDispatched = True Then
+        ' Rows(0) is read when HasDispatched is True and a dispatched id matched a schedule row.
+        If HasDispatched = True AndAlso DGVDispatchedFlights.Rows.Count > 0 Then
             DGVDispatchedFlights.Rows(0).Selected = False
         End If
 
-        ' Same rule for the booked grid: HasBooked True with no matching row leaves Rows(0) out of
-        ' range.
-        If HasBooked = True Then
+        ' Same rule for the booked grid.
+        If HasBooked = True AndAlso DGVBookedFlights.Rows.Count > 0 Then
             DGVBookedFlights.Rows(0).Selected = False
         End If
 
         DebugTime.Stop()
-        ' Elapsed.Seconds is only the seconds part of the time, not the total. A 75-second load
-        ' shows as 15 sec.
-        TSStatus.Text = "Routes Loaded: (" & DebugTime.Elapsed.Seconds & " sec.)"
+        ' The whole seconds of the load: a 75-second load shows as 75 sec.
+        TSStatus.Text = "Routes Loaded: (" & Int(DebugTime.Elapsed.TotalSeconds) & " sec.)"
 
     End Sub
 

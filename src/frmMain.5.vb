@@ -33,7 +33,7 @@ Partial Public Class frmMain
                     Next
                     ' This clears the grid's default first-row selection so that no flight counts
                     ' as chosen until the user clicks one.
-                    DGVAllFlights.Rows(0).Selected = False
+                    If DGVAllFlights.Rows.Count > 0 Then DGVAllFlights.Rows(0).Selected = False
                     TSStatus.Text = StatusBarMessage(10) & " Arriving " & txtAFArICAO.Text
                 End If
             Else
@@ -44,7 +44,7 @@ Partial Public Class frmMain
                         End If
 
                     Next
-                    DGVAllFlights.Rows(0).Selected = False
+                    If DGVAllFlights.Rows.Count > 0 Then DGVAllFlights.Rows(0).Selected = False
                     TSStatus.Text = StatusBarMessage(10) & " Departing " & txtAFDeICAO.Text
                 Else
                     For i As Integer = 0 To UBound(mySchedule) - 1
@@ -55,7 +55,7 @@ Partial Public Class frmMain
                         End If
                     Next
                     TSStatus.Text = StatusBarMessage(10) & " Departing " & txtAFDeICAO.Text & " And Arriving " & txtAFArICAO.Text
-                    DGVAllFlights.Rows(0).Selected = False
+                    If DGVAllFlights.Rows.Count > 0 Then DGVAllFlights.Rows(0).Selected = False
                 End If
             End If
 

@@ -10,7 +10,7 @@ Module modXML
             Dim i As Integer = 0
             Dim node As XmlNode
             myVAData = New VAData
-            myPilotData = New PilotData
+            myPilotData = New PilotData With {.pilot_un = user, .pilot_pw = pass}
             Dim doc As XmlDocument = New XmlDocument
             doc.Load("http://www.skyledger.example/rio/rio_login_get.php?un=" + Uri.EscapeDataString(user) + "&pw=" + Uri.EscapeDataString(pass))
             Dim nList As XmlNodeList = doc.SelectNodes("/login")

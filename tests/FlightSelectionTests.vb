@@ -7,10 +7,17 @@ Public Class FlightSelectionTests
                    main.cmdNewFlight.PerformClick()
                    Assert.Equal({"11", "12"}, Column(main.DGVLocationFlights, 0))
                    Assert.Equal({"11", "12", "13", "14"}, Column(main.DGVAllFlights, 0))
+                   main.tcSelectFlight.SelectedIndex = 3
+                   main.txtAFDeICAO.Text = "ksea"
+                   main.cmdFilterAllFlights.PerformClick()
+                   Assert.EndsWith("Departing KSEA", main.TSStatus.Text)
                    IXLETEC.myVAData.op_lock_flts = 0
                    IXLETEC.mySchedule(1).avail = "-------"
                    main.cmdNewFlight.PerformClick()
                    Assert.Equal({"11", "16"}, Column(main.DGVLocationFlights, 0))
+                   main = LogIn("asmith", "pilot&456")
+                   main.cmdNewFlight.PerformClick()
+                   Assert.Equal({"14"}, Column(main.DGVLocationFlights, 0))
                End Sub)
     End Sub
 

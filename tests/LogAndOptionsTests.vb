@@ -52,7 +52,8 @@ Public Class LogAndOptionsTests
     <Fact>
     Public Sub OptionsAreSavedAndReadBackByTheNextLoad()
         UI.Run(Sub()
-                   Dim main As IXLETEC.frmMain = LogIn("jdoe", "pilot123")
+                   Dim main As IXLETEC.frmMain = LogIn("jdoe", "pilot123", remember:=True)
+                   Assert.NotEqual("pilot123", IXLETEC.My.MySettings.Default.SavedPass)
                    main.cmdClientOptions.PerformClick()
                    main.rbBlockFSZuluTime.Checked = True
                    main.rbRadioEnabled.Checked = True
@@ -63,7 +64,7 @@ Public Class LogAndOptionsTests
                    main = NewForm()
                    IXLETEC.My.MySettings.Default.Reset()
                    Assert.Equal({True, True, False}, {main.rbBlockFSZuluTime.Checked, main.rbRadioEnabled.Checked, main.rbLocalTime.Checked})
-                   Assert.Equal({"123.45", "40", "40"}, {main.txtCOMM2.Text, CStr(main.tbVolume.Value), CStr(main.mpRadio.settings.volume)})
+                   Assert.Equal({"123.45", "40", "40", "pilot123"}, {main.txtCOMM2.Text, CStr(main.tbVolume.Value), CStr(main.mpRadio.settings.volume), main.txtPnlLoginPW.Text})
                End Sub)
     End Sub
 

@@ -1,3 +1,5 @@
+Imports System.Net
+
 Public Class LoginTests
 
     <Fact>
@@ -10,6 +12,20 @@ Public Class LoginTests
                    Assert.Equal({"Monthly interest", "Jumpseat to KBOS", "Pilot pay SLV100"}, Column(main.DGVTransactions, 2))
                    main = LogIn("asmith", "pilot&456")
                    Assert.Equal("Anna Smith", main.lblPilotName.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PilotInfoFetchesTheDataAgainAfterAFailedFetch()
+        UI.Run(Sub()
+                   Dim main As IXLETEC.frmMain = LogIn("jdoe", "pilot123")
+                   Dim service As IWebProxy = WebRequest.DefaultWebProxy
+                   IXLETEC.myData(0) = False ' as a jumpseat leaves it
+                   WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+                   Answering({DialogResult.OK}, Sub() main.cmdPilotInfo.PerformClick())
+                   WebRequest.DefaultWebProxy = service
+                   main.cmdPilotInfo.PerformClick()
+                   Assert.Equal("John Doe", main.lblPilotName.Text)
                End Sub)
     End Sub
 

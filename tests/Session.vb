@@ -33,9 +33,10 @@ Module Session
         Return main
     End Function
 
-    Public Function LogIn(user As String, password As String) As IXLETEC.frmMain
+    Public Function LogIn(user As String, password As String, Optional remember As Boolean = False) As IXLETEC.frmMain
         StartService()
         Dim main As IXLETEC.frmMain = NewForm()
+        main.chkRemember.Checked = remember
         main.txtPnlLoginUN.Text = user
         main.txtPnlLoginPW.Text = password
         main.cmdPnlLoginLG.PerformClick()
@@ -117,10 +118,10 @@ Module Flights
         Tick(main.tmrCheckEng)
         Tick(main.tmrBeforeTakeoff)
         Sim.SetValue("0366", "0")
-        Sim.SetValue("02B8", CStr(150 * 128))
+        Sim.SetValue("02BC", CStr(150 * 128))
         Tick(main.tmrBeforeTakeoff)
         Sim.SetValue("31E4", CStr(15 * 65536))
-        Sim.SetValue("02B8", CStr(160 * 128))
+        Sim.SetValue("02BC", CStr(160 * 128))
         Tick(main.tmrBeforeTakeoff)
         Return main
     End Function

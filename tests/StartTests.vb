@@ -3,9 +3,8 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsLoginPanelWithRememberedUser()
         UI.Run(Sub()
+                   LogIn("jdoe", "pilot123", remember:=True)
                    IXLETEC.My.MyProject.Forms.frmMain = Nothing
-                   IXLETEC.My.MySettings.Default.RememberMe = 1
-                   IXLETEC.My.MySettings.Default.SavedUser = "jdoe"
                    Dim loginShown As Boolean, user As String = Nothing
                    Dim look As New Timer With {.Interval = 200, .Enabled = True}
                    AddHandler look.Tick, Sub()
