@@ -146,8 +146,8 @@ Partial Public Class frmMain
                 lblPilotCargo.Text = myPilotData.pilot_cargo.ToString("N")
 
                 lblAccountBalance.Text = "v" & myPilotData.pilot_ab.ToString("C")
+                TSStatus.Text = StatusBarMessage(4)
             End If
-            TSStatus.Text = StatusBarMessage(4)
         Catch x As Exception
             Dim err As New ErrorLogger()
             err.WriteToErrorLog(x.Message, x.StackTrace, "CMD Pilot Info")
