@@ -11,4 +11,4 @@ service=$!
 trap 'kill $service' EXIT
 [ -f sim.txt ] || cp stubs/sim/sim.txt sim.txt
 export FSUIPC_SIM="$PWD/sim.txt" MONO_IOMAP=all http_proxy=http://127.0.0.1:8642
-if [ -n "${DISPLAY:-}" ]; then mono src/bin/Debug/net48/IXLETEC.exe; else xvfb-run -a mono src/bin/Debug/net48/IXLETEC.exe; fi
+if [ -n "${DISPLAY:-}" ]; then mono src/bin/Debug/net48/IXLETEC.exe; else xvfb-run -a -n $((100 + RANDOM % 900)) mono src/bin/Debug/net48/IXLETEC.exe; fi
