@@ -273,8 +273,8 @@ Partial Class frmMain
     Friend WithEvents lbl_GS As System.Windows.Forms.Label
     Friend WithEvents lbl_Mach As System.Windows.Forms.Label
     Friend WithEvents cmdCancelThisFlight As System.Windows.Forms.Button
-    Friend WithEvents lbl_TAS As System.Windows.Forms.Label
     Friend WithEvents lbl_IAS As System.Windows.Forms.Label
+    Friend WithEvents lbl_TAS As System.Windows.Forms.Label
     Friend WithEvents lbl_Altitude As System.Windows.Forms.Label
     Friend WithEvents lbl_Heading As System.Windows.Forms.Label
     Friend WithEvents lbl_Longitude As System.Windows.Forms.Label

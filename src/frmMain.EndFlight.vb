@@ -32,8 +32,8 @@ Partial Public Class frmMain
             lbl_Longitude.Text = Math.Round(mySimData.sim_longitude, 6)
             lbl_Heading.Text = mySimData.sim_hdg
             lbl_Altitude.Text = mySimData.sim_altitude & " :: " & mySimData.sim_vs & " fpm"
-            lbl_IAS.Text = mySimData.sim_ias
             lbl_TAS.Text = mySimData.sim_tas
+            lbl_IAS.Text = mySimData.sim_ias
             lbl_Mach.Text = mySimData.sim_mach
             lbl_GS.Text = mySimData.sim_gs
 

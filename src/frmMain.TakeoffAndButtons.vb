@@ -67,8 +67,7 @@ Partial Public Class frmMain
                 Else
                     If VRChk = False Then
                         VRChk = True
-                        ' sim_tas holds the indicated airspeed (offset 02BC), as the gear and flap entries log it.
-                        myFlight.vr = mySimData.sim_tas
+                        myFlight.vr = mySimData.sim_ias
                         Dim strLOTC As String = ""
                         Select Case My.Settings.SavedBlocks
                             Case 0
@@ -97,7 +96,7 @@ Partial Public Class frmMain
                     End If
                     If mySimData.sim_radioalt > 35 Then
                         V2Chk = True
-                        myFlight.v2 = mySimData.sim_tas
+                        myFlight.v2 = mySimData.sim_ias
                         tmrBeforeTakeoff.Enabled = False
                         tmrTrackFlight.Enabled = True
                     End If

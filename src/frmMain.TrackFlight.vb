@@ -32,8 +32,8 @@ Partial Public Class frmMain
                 lbl_Longitude.Text = Math.Round(mySimData.sim_longitude, 6)
                 lbl_Heading.Text = mySimData.sim_hdg
                 lbl_Altitude.Text = mySimData.sim_altitude & " :: " & mySimData.sim_vs & " fpm"
-                lbl_IAS.Text = mySimData.sim_ias
                 lbl_TAS.Text = mySimData.sim_tas
+                lbl_IAS.Text = mySimData.sim_ias
                 lbl_Mach.Text = mySimData.sim_mach
                 lbl_GS.Text = mySimData.sim_gs
 
@@ -141,7 +141,7 @@ Partial Public Class frmMain
                         ' ft radio altitude. For example, samples of -300, -200 and -100 fpm give
                         ' -200.
                         myFlight.land_rate = Math.Round((VSValue / VSCount), 0)
-                        myFlight.land_speed = mySimData.sim_tas
+                        myFlight.land_speed = mySimData.sim_ias
 
                         'Write to form
                         lbl_BlockOn.Text = myFlight.block_on
@@ -266,9 +266,9 @@ Partial Public Class frmMain
                             ' written once rather than on every tick.
                             myFlight.GearStatus = mySimData.sim_gear_status
                             If myFlight.GearStatus = True Then
-                                WriteToFlightLog("N," & GetTime() & ",Gear Up " & mySimData.sim_tas & " IAS<br>", 1, myFlight.file_name)
+                                WriteToFlightLog("N," & GetTime() & ",Gear Up " & mySimData.sim_ias & " IAS<br>", 1, myFlight.file_name)
                             Else
-                                WriteToFlightLog("N," & GetTime() & ",Gear Down " & mySimData.sim_tas & " IAS<br>", 1, myFlight.file_name)
+                                WriteToFlightLog("N," & GetTime() & ",Gear Down " & mySimData.sim_ias & " IAS<br>", 1, myFlight.file_name)
                             End If
                         End If
 
@@ -278,7 +278,7 @@ Partial Public Class frmMain
                             ' Flap changes are logged only when the flap value differs from the
                             ' last one stored, and only above 25 ft radio altitude.
                             myFlight.FlapStatus = mySimData.sim_cur_flaps
-                            WriteToFlightLog("N," & GetTime() & ",Flaps " & myFlight.FlapStatus & " -- " & mySimData.sim_tas & " IAS<br>", 1, myFlight.file_name)
+                            WriteToFlightLog("N," & GetTime() & ",Flaps " & myFlight.FlapStatus & " -- " & mySimData.sim_ias & " IAS<br>", 1, myFlight.file_name)
                         End If
 
                         'Verify Banking
@@ -401,8 +401,8 @@ Partial Public Class frmMain
                         ' line for True. Above 305 knots and from 256 to 305 knots the messages
                         ' differ, but the rating and maintenance entries are the same. GearCheck
                         ' also stops a second charge while the latch is set.
-                        If mySimData.sim_tas > 255 Then
-                            If mySimData.sim_tas > 305 Then
+                        If mySimData.sim_ias > 255 Then
+                            If mySimData.sim_ias > 305 Then
                                 If GearCheck = False Then
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Gear were extended beyond 300 knots some major damage has occured,"
                                     myFlight.penalty_type = myFlight.penalty_type & "2,"
@@ -433,8 +433,8 @@ Partial Public Class frmMain
                         ' Flaps are charged above 285 knots with the same two message bands and
                         ' amounts as the gear. Penalty type 1 is recorded here, where the gear
                         ' check records 2.
-                        If mySimData.sim_tas > 285 Then
-                            If mySimData.sim_tas > 305 Then
+                        If mySimData.sim_ias > 285 Then
+                            If mySimData.sim_ias > 305 Then
                                 If FlapCheck = False Then
                                     myFlight.penalty_disc = myFlight.penalty_disc & "Flaps were extended beyond 300 knots some major damage has occured,"
                                     myFlight.penalty_type = myFlight.penalty_type & "1,"
@@ -559,7 +559,7 @@ Partial Public Class frmMain
                                          Math.Round(mySimData.sim_latitude, 6) & "," & _
                                          Math.Round(mySimData.sim_longitude, 6) & "," & _
                                          mySimData.sim_hdg & "," & _
-                                         mySimData.sim_ias & "," & _
+                                         mySimData.sim_tas & "," & _
                                          mySimData.sim_gs & "," & _
                                          mySimData.sim_altitude & "<br>", 1, myFlight.file_name)
 

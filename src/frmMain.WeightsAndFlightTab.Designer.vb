@@ -206,8 +206,8 @@ Partial Class frmMain
         Me.tpACARS.Controls.Add(Me.lbl_GS)
         Me.tpACARS.Controls.Add(Me.lbl_Mach)
         Me.tpACARS.Controls.Add(Me.cmdCancelThisFlight)
-        Me.tpACARS.Controls.Add(Me.lbl_TAS)
         Me.tpACARS.Controls.Add(Me.lbl_IAS)
+        Me.tpACARS.Controls.Add(Me.lbl_TAS)
         Me.tpACARS.Controls.Add(Me.lbl_Altitude)
         Me.tpACARS.Controls.Add(Me.lbl_Heading)
         Me.tpACARS.Controls.Add(Me.lbl_Longitude)
@@ -405,29 +405,29 @@ Partial Class frmMain
         Me.cmdCancelThisFlight.Text = "Cancel This Flight"
         Me.cmdCancelThisFlight.UseVisualStyleBackColor = True
         '
-        'lbl_TAS
-        '
-        Me.lbl_TAS.BackColor = System.Drawing.Color.White
-        Me.lbl_TAS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lbl_TAS.ForeColor = System.Drawing.Color.Black
-        Me.lbl_TAS.Location = New System.Drawing.Point(530, 343)
-        Me.lbl_TAS.Name = "lbl_TAS"
-        Me.lbl_TAS.Size = New System.Drawing.Size(245, 16)
-        Me.lbl_TAS.TabIndex = 89
-        Me.lbl_TAS.Text = "Flight Number:"
-        Me.lbl_TAS.TextAlign = System.Drawing.ContentAlignment.TopRight
-        '
         'lbl_IAS
         '
         Me.lbl_IAS.BackColor = System.Drawing.Color.White
         Me.lbl_IAS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_IAS.ForeColor = System.Drawing.Color.Black
-        Me.lbl_IAS.Location = New System.Drawing.Point(530, 328)
+        Me.lbl_IAS.Location = New System.Drawing.Point(530, 343)
         Me.lbl_IAS.Name = "lbl_IAS"
         Me.lbl_IAS.Size = New System.Drawing.Size(245, 16)
-        Me.lbl_IAS.TabIndex = 88
+        Me.lbl_IAS.TabIndex = 89
         Me.lbl_IAS.Text = "Flight Number:"
         Me.lbl_IAS.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lbl_TAS
+        '
+        Me.lbl_TAS.BackColor = System.Drawing.Color.White
+        Me.lbl_TAS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbl_TAS.ForeColor = System.Drawing.Color.Black
+        Me.lbl_TAS.Location = New System.Drawing.Point(530, 328)
+        Me.lbl_TAS.Name = "lbl_TAS"
+        Me.lbl_TAS.Size = New System.Drawing.Size(245, 16)
+        Me.lbl_TAS.TabIndex = 88
+        Me.lbl_TAS.Text = "Flight Number:"
+        Me.lbl_TAS.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'lbl_Altitude
         '

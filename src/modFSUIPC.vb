@@ -29,8 +29,8 @@ Module modFSUIPC
     Public altitude As New Offset(Of Integer)(&H574) '1396
     Public latitude As New Offset(Of Long)(&H560) '1376
     Public longitude As New Offset(Of Long)(&H568) '1384
-    Public tas As New Offset(Of Integer)(&H2BC) '700
-    Public ias As New Offset(Of Integer)(&H2B8) '696
+    Public ias As New Offset(Of Integer)(&H2BC) '700
+    Public tas As New Offset(Of Integer)(&H2B8) '696
     Public magvar As New Offset(Of Short)(&H2A0) '672
     Public heading As New Offset(Of Integer)(&H580) '1408
     Public vspeed As New Offset(Of Short)(&H842) '2114
@@ -97,8 +97,8 @@ Module modFSUIPC
         Public sim_latitude As Double
         Public sim_longitude As Double
         Public sim_start_fuel As Integer
-        Public sim_tas As Integer
         Public sim_ias As Integer
+        Public sim_tas As Integer
         Public sim_hdg As Integer
         Public sim_vs As Integer
         Public sim_gs As Integer
@@ -238,8 +238,8 @@ Module modFSUIPC
             ' western longitude.
             mySimData.sim_longitude = CDbl(longitude.Value * 360D / (65536D * 65536D * 65536D * 65536D))
             ' Divided by 128, so a raw 12800 gives 100.
-            mySimData.sim_tas = CInt(Math.Round(tas.Value / 128))
             mySimData.sim_ias = CInt(Math.Round(ias.Value / 128))
+            mySimData.sim_tas = CInt(Math.Round(tas.Value / 128))
             mySimData.sim_ap_master = apmaster.Value
             mySimData.sim_ap_nav = apnav.Value
             mySimData.sim_ap_hdg = aphdg.Value
