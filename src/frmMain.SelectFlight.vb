@@ -17,21 +17,21 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub cmdNewFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNewFlight.Click
 
-        Dim CTemp As Integer
-        Dim ATemp As Integer
-        Dim BTemp As Integer
+        Dim DayMatch As Integer
+        Dim ScheduleAvail As Integer
+        Dim AircraftAvail As Integer
         Dim i As Integer
         Dim DayLoopStr As String
         Dim DayAvail As String
         Dim CheckCount As Integer
-        Dim HasJumpseat As Integer
-        Dim FirstDay As Integer
+        Dim HasCert As Integer
+        Dim LocationMatch As Integer
         Dim myCertAcft() As String
         ' Times the whole load for the final status-bar message.
         Dim DebugTime As System.Diagnostics.Stopwatch = New System.Diagnostics.Stopwatch
 
 
-        HasJumpseat = 0
+        HasCert = 0
 
         DebugTime.Start()
 
@@ -70,25 +70,24 @@ Partial Public Class frmMain
         ' The flag is set only when GrabScheduleData returns True, so a failed fetch is retried on
         ' the next click.
         If Not myData(2) Then
-            Dim verify As Boolean = GrabScheduleData(myVAData.va_id)
-            If verify = True Then
-                HasJumpseat = 0
+            If GrabScheduleData(myVAData.va_id) = True Then
+                HasCert = 0
                 DayAvail = ""
-                FirstDay = 0
-                CTemp = 0
-                ATemp = 0
-                BTemp = 0
+                LocationMatch = 0
+                DayMatch = 0
+                ScheduleAvail = 0
+                AircraftAvail = 0
                 CheckCount = 0
                 i = 0
                 myData(2) = True
             End If
         Else
-            HasJumpseat = 0
+            HasCert = 0
             DayAvail = ""
-            FirstDay = 0
-            CTemp = 0
-            ATemp = 0
-            BTemp = 0
+            LocationMatch = 0
+            DayMatch = 0
+            ScheduleAvail = 0
+            AircraftAvail = 0
             CheckCount = 0
             i = 0
         End If
@@ -129,18 +128,18 @@ Partial Public Class frmMain
             ' InStr gives a position, not a True/False. Each check adds 1 only when its text is
             ' found at the very start (a match later or no match adds 0). When all five checks
             ' match at the start, the sum below is 5.
-            FirstDay = If(InStr(myLoc, mySchedule(q).deicao) = 1, 1, 0)
-            CTemp = InStr(DayAvail, DayLoopStr)
-            BTemp = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
-            ATemp = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
+            LocationMatch = If(InStr(myLoc, mySchedule(q).deicao) = 1, 1, 0)
+            DayMatch = InStr(DayAvail, DayLoopStr)
+            AircraftAvail = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
+            ScheduleAvail = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
 
             ' Stops at the first certificate that starts with the aircraft code, leaving
-            ' HasJumpseat at 1. If none does, it is 0.
+            ' HasCert at 1. If none does, it is 0.
             For i = 0 To UBound(myCertAcft)
 
-                HasJumpseat = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
+                HasCert = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
 
-                If HasJumpseat = 1 Then
+                If HasCert = 1 Then
                     Exit For
                 End If
 
@@ -151,7 +150,7 @@ Partial Public Class frmMain
             ' three checks count, so the required total is 3.
             If myVAData.op_lock_flts = 1 Then
 
-                CheckCount = FirstDay + CTemp + BTemp + ATemp + HasJumpseat
+                CheckCount = LocationMatch + DayMatch + AircraftAvail + ScheduleAvail + HasCert
 
                 If CheckCount = 5 Then
                     DGVLocationFlights.Rows.Add(mySchedule(q).schid, _
@@ -165,7 +164,7 @@ Partial Public Class frmMain
                 End If
             Else
 
-                CheckCount = FirstDay + CTemp + HasJumpseat
+                CheckCount = LocationMatch + DayMatch + HasCert
 
                 If CheckCount = 3 Then
                     DGVLocationFlights.Rows.Add(mySchedule(q).schid, _
@@ -208,26 +207,26 @@ Partial Public Class frmMain
 
             DayAvail = mySchedule(q).avail.Substring(DayLocation - 1, 1)
 
-            CTemp = InStr(DayAvail, DayLoopStr)
-            BTemp = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
-            ATemp = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
+            DayMatch = InStr(DayAvail, DayLoopStr)
+            AircraftAvail = If(InStr(mySchedule(q).acstat, "AV") = 1, 1, 0)
+            ScheduleAvail = If(InStr(mySchedule(q).schstat, "AV") = 1, 1, 0)
 
             For i = 0 To UBound(myCertAcft)
 
-                HasJumpseat = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
+                HasCert = If(InStr(myCertAcft(i), mySchedule(q).acicao) = 1, 1, 0)
 
-                If HasJumpseat = 1 Then
+                If HasCert = 1 Then
                     Exit For
                 End If
 
             Next
 
-            CheckCount = CTemp + BTemp + ATemp + HasJumpseat
+            CheckCount = DayMatch + AircraftAvail + ScheduleAvail + HasCert
 
             ' Same rule as the first pass minus the location term, so the targets are 4 and 2
             ' instead of 5 and 3.
             If myVAData.op_lock_flts = 1 Then
-                CheckCount = CTemp + BTemp + ATemp + HasJumpseat
+                CheckCount = DayMatch + AircraftAvail + ScheduleAvail + HasCert
                 If CheckCount = 4 Then
                     DGVAllFlights.Rows.Add(mySchedule(q).schid, _
                                         mySchedule(q).fltnum, _
@@ -239,7 +238,7 @@ Partial Public Class frmMain
                                         mySchedule(q).avail)
                 End If
             Else
-                CheckCount = CTemp + HasJumpseat
+                CheckCount = DayMatch + HasCert
                 If CheckCount = 2 Then
                     DGVAllFlights.Rows.Add(mySchedule(q).schid, _
                                         mySchedule(q).fltnum, _
@@ -272,16 +271,13 @@ Partial Public Class frmMain
         ' BookedXML is loaded once per session, like the schedule. After that, the BookedFlights
         ' and DispatchedFlights arrays already loaded are reused.
         If Not myData(3) Then
-            Dim verify As Boolean = GrabBookedXML(myPilotData.pilot_id)
-            If verify = True Then
+            If GrabBookedXML(myPilotData.pilot_id) = True Then
                 If HasDispatched = True Then
                     ' The array is read two entries at a time, and only the even index is used as
                     ' a schedule id. With {12, x, 45, y}, ids 12 and 45 are looked up.
                     For j = 0 To UBound(DispatchedFlights) - 1 Step 2
-                        Dim DispatchStr As Integer
-                        DispatchStr = DispatchedFlights(j)
                         For t = 0 To UBound(mySchedule) - 1
-                            If mySchedule(t).schid = DispatchStr Then
+                            If mySchedule(t).schid = DispatchedFlights(j) Then
                                 DGVDispatchedFlights.Rows.Add(mySchedule(t).schid, _
                                                       mySchedule(t).fltnum, _
                                                       mySchedule(t).deicao, _
@@ -299,10 +295,8 @@ Partial Public Class frmMain
                 If HasBooked = True Then
                     ' Booked flights use the same even-index layout as the dispatched list.
                     For j = 0 To UBound(BookedFlights) - 1 Step 2
-                        Dim BookedStr As Integer
-                        BookedStr = BookedFlights(j)
                         For t = 0 To UBound(mySchedule) - 1
-                            If mySchedule(t).schid = BookedStr Then
+                            If mySchedule(t).schid = BookedFlights(j) Then
                                 DGVBookedFlights.Rows.Add(mySchedule(t).schid, _
                                                       mySchedule(t).fltnum, _
                                                       mySchedule(t).deicao, _
@@ -321,10 +315,8 @@ Partial Public Class frmMain
         Else
             If HasDispatched = True Then
                 For j = 0 To UBound(DispatchedFlights) - 1 Step 2
-                    Dim DispatchStr As Integer
-                    DispatchStr = DispatchedFlights(j)
                     For t = 0 To UBound(mySchedule) - 1
-                        If mySchedule(t).schid = DispatchStr Then
+                        If mySchedule(t).schid = DispatchedFlights(j) Then
                             DGVDispatchedFlights.Rows.Add(mySchedule(t).schid, _
                                                   mySchedule(t).fltnum, _
                                                   mySchedule(t).deicao, _
@@ -340,10 +332,8 @@ Partial Public Class frmMain
             End If
             If HasBooked = True Then
                 For j = 0 To UBound(BookedFlights) - 1 Step 2
-                    Dim BookedStr As Integer
-                    BookedStr = BookedFlights(j)
                     For t = 0 To UBound(mySchedule) - 1
-                        If mySchedule(t).schid = BookedStr Then
+                        If mySchedule(t).schid = BookedFlights(j) Then
                             DGVBookedFlights.Rows.Add(mySchedule(t).schid, _
                                                   mySchedule(t).fltnum, _
                                                   mySchedule(t).deicao, _
