@@ -154,9 +154,9 @@ Partial Public Class frmMain
             Dim InstType As String
             Dim cnt As Integer
             Dim penType() As String
-            Dim cntApply As String()
-            Dim errLine() As String
-            Dim Line() As String
+            Dim penDisc As String()
+            Dim penMaint() As String
+            Dim penRating() As String
 
             CheckRadio(0)
             InstType = ""
@@ -330,16 +330,16 @@ Partial Public Class frmMain
             ' are written only when at least one penalty entry exists.
             If myFlight.penalty_rating.Length > 0 Then
 
-                cntApply = Split(myFlight.penalty_disc, ",")
+                penDisc = Split(myFlight.penalty_disc, ",")
                 penType = Split(myFlight.penalty_type, ",")
-                Line = Split(myFlight.penalty_rating, ",")
-                errLine = Split(myFlight.penalty_maint, ",")
+                penRating = Split(myFlight.penalty_rating, ",")
+                penMaint = Split(myFlight.penalty_maint, ",")
 
                 ' Each list ends with a comma, so Split yields an empty final element, and
                 ' stopping at UBound - 1 skips it. Example: "a,b," splits into three elements and
                 ' the loop covers 0 and 1.
-                For cnt = 0 To UBound(cntApply) - 1
-                    WriteToFlightLog(cntApply(cnt) & " (" & Line(cnt) & ") (" & errLine(cnt) & ")<br>", 1, myFlight.file_name)
+                For cnt = 0 To UBound(penDisc) - 1
+                    WriteToFlightLog(penDisc(cnt) & " (" & penRating(cnt) & ") (" & penMaint(cnt) & ")<br>", 1, myFlight.file_name)
                 Next
                 WriteToFlightLog("</td></tr><tr><td height='19' width='31%'>&nbsp;</td><td height='19' width='68%'>&nbsp;</td></tr>", 1, myFlight.file_name)
                 WriteToFlightLog("<tr><td height='19' width='31%'>&nbsp;</td><td height='19' width='68%'>&nbsp;</td></tr>", 1, myFlight.file_name)

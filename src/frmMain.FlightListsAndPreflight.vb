@@ -293,8 +293,7 @@ Partial Public Class frmMain
 #Region "Preflight And Jumpseat"
 
     Private Sub cmdJumpseat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJumpseat.Click
-        Dim myPirepID As Integer = myPilotData.pilot_id
-        Dim myPirep As String = ""
+        Dim myJumpICAO As String = ""
 
         ' Answering No leaves all state unchanged.
         If MsgBox("Are you sure you want to jumpseat?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -306,7 +305,7 @@ Partial Public Class frmMain
                         With mySchedule(i)
                             ' This holds the arrival ICAO of the matched flight. It stays empty,
                             ' with a cost of 0, if no schedule entry matches JumpSchID.
-                            myPirep = .aricao
+                            myJumpICAO = .aricao
                             If .fctick > 0 Then
                                 myAirCost = .fctick
                             Else
@@ -321,7 +320,7 @@ Partial Public Class frmMain
 
                 ' The pilot data is reloaded only after a successful jumpseat, so that the pilot's
                 ' location reflects the move. Panels switch only if that reload also succeeds.
-                If PerformJumpseat(myPirepID, myPirep, myAirCost) = True Then
+                If PerformJumpseat(myPilotData.pilot_id, myJumpICAO, myAirCost) = True Then
                     myData(0) = False
 
                     If GrabLoginXML(myPilotData.pilot_un, myPilotData.pilot_pw) = True Then

@@ -11,13 +11,13 @@ Partial Public Class frmMain
                 lblPFReadyToFly.Text = "YES"
                 lblPFReadyToFly.ForeColor = Color.Green
                 'check if plane is at airport, accuracy within 15 miles
-                Dim isHere As Integer
+                Dim milesAway As Integer
                 ' CInt rounds halves to even, so a distance of 14.5 becomes 14 and passes, while
                 ' 15.4 becomes 15 and fails.
-                isHere = CInt(distance(ChkLat, ChkLon, mySimData.sim_latitude, mySimData.sim_longitude, "M"c))
+                milesAway = CInt(distance(ChkLat, ChkLon, mySimData.sim_latitude, mySimData.sim_longitude, "M"c))
                 ' The timer stops only once the aircraft is both ready and within range. Until
                 ' then it keeps polling, and the start button stays disabled.
-                If isHere < 15 Then
+                If milesAway < 15 Then
                     lblPFCorrectLocation.Text = "YES"
                     lblPFCorrectLocation.ForeColor = Color.Green
                     TSStatus.Text = StatusBarMessage(20)

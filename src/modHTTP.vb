@@ -13,36 +13,36 @@ Module modHTTP
         Dim request_str As System.Text.StringBuilder
         Dim sendStream As Stream = Nothing
         Dim reader As StreamReader
-        Dim CreatePostRequest As HttpWebRequest
-        Dim GetResponse As HttpWebResponse = Nothing
+        Dim postRequest As HttpWebRequest
+        Dim postResponse As HttpWebResponse = Nothing
         Try
             uriPost = New Uri("http://www.flightreports.example/rio/send_flight_status.php")
-            CreatePostRequest = CType(HttpWebRequest.Create(uriPost), HttpWebRequest)
-            CreatePostRequest.ServicePoint.Expect100Continue = False
-            CreatePostRequest.Method = "POST"
-            CreatePostRequest.ContentType = "application/x-www-form-urlencoded"
+            postRequest = CType(HttpWebRequest.Create(uriPost), HttpWebRequest)
+            postRequest.ServicePoint.Expect100Continue = False
+            postRequest.Method = "POST"
+            postRequest.ContentType = "application/x-www-form-urlencoded"
             request_str = New System.Text.StringBuilder
             request_str.Append("sid=" + UrlEncode(schid))
             request_str.Append("&fid=" + UrlEncode(fleetid))
             request_str.Append("&sta=" + UrlEncode(status))
             requestData = Encoding.UTF8.GetBytes(request_str.ToString)
-            CreatePostRequest.ContentLength = requestData.Length
+            postRequest.ContentLength = requestData.Length
             Try
-                sendStream = CreatePostRequest.GetRequestStream
+                sendStream = postRequest.GetRequestStream
                 sendStream.Write(requestData, 0, requestData.Length)
             Finally
                 If Not sendStream Is Nothing Then sendStream.Close()
             End Try
             Try
-                GetResponse = CType(CreatePostRequest.GetResponse, System.Net.HttpWebResponse)
-                reader = New StreamReader(GetResponse.GetResponseStream())
+                postResponse = CType(postRequest.GetResponse, System.Net.HttpWebResponse)
+                reader = New StreamReader(postResponse.GetResponseStream())
                 Return True
             Catch e As Exception
                 Dim el As New ErrorLogger
                 el.WriteToErrorLog(e.Message, e.StackTrace, "Send Flight Status")
                 Return False
             Finally
-                If Not GetResponse Is Nothing Then GetResponse.Close()
+                If Not postResponse Is Nothing Then postResponse.Close()
             End Try
         Catch ex As Exception
             frmMain.TSPosition.Text = "Could Not Connect To FLIGHTREPORTS"
@@ -56,14 +56,14 @@ Module modHTTP
         Dim request_str As System.Text.StringBuilder
         Dim sendStream As Stream = Nothing
         Dim reader As StreamReader
-        Dim CreatePostRequest As HttpWebRequest
-        Dim GetResponse As HttpWebResponse = Nothing
+        Dim postRequest As HttpWebRequest
+        Dim postResponse As HttpWebResponse = Nothing
 
         uriPost = New Uri("http://www.flightreports.example/rio/rio_mposition.php")
-        CreatePostRequest = CType(HttpWebRequest.Create(uriPost), HttpWebRequest)
-        CreatePostRequest.ServicePoint.Expect100Continue = False
-        CreatePostRequest.Method = "POST"
-        CreatePostRequest.ContentType = "application/x-www-form-urlencoded"
+        postRequest = CType(HttpWebRequest.Create(uriPost), HttpWebRequest)
+        postRequest.ServicePoint.Expect100Continue = False
+        postRequest.Method = "POST"
+        postRequest.ContentType = "application/x-www-form-urlencoded"
         request_str = New System.Text.StringBuilder
         request_str.Append("posid=" + UrlEncode(PositionID))
         request_str.Append("&vaid=" + UrlEncode(myVAData.va_id))
@@ -99,9 +99,9 @@ Module modHTTP
         request_str.Append("&sta=" + UrlEncode(FlightStatus))
 
         requestData = Encoding.UTF8.GetBytes(request_str.ToString)
-        CreatePostRequest.ContentLength = requestData.Length
+        postRequest.ContentLength = requestData.Length
         Try
-            sendStream = CreatePostRequest.GetRequestStream
+            sendStream = postRequest.GetRequestStream
             sendStream.Write(requestData, 0, requestData.Length)
         Catch
             Return False
@@ -109,14 +109,14 @@ Module modHTTP
             If Not sendStream Is Nothing Then sendStream.Close()
         End Try
         Try
-            GetResponse = CType(CreatePostRequest.GetResponse, System.Net.HttpWebResponse)
-            reader = New StreamReader(GetResponse.GetResponseStream())
+            postResponse = CType(postRequest.GetResponse, System.Net.HttpWebResponse)
+            reader = New StreamReader(postResponse.GetResponseStream())
             Return True
         Catch e As Exception
             frmMain.TSPosition.Text = "Last Position Update: Could Not Connect To FLIGHTREPORTS"
             Return False
         Finally
-            If Not GetResponse Is Nothing Then GetResponse.Close()
+            If Not postResponse Is Nothing Then postResponse.Close()
         End Try
     End Function
 
@@ -365,10 +365,10 @@ Module modHTTP
         Try
             frmMain.TSStatus.Text = "Connecting To IXLETEC Servers..."
             frmMain.Refresh()
-            Dim filedone As String = Application.StartupPath & "\Saved\"
+            Dim savedFile As String = Application.StartupPath & "\Saved\"
             Dim uniq As String = ""
             Dim verify As String = ""
-            Dim regXML As String = ""
+            Dim flightID As String = ""
             LogString = ""
             Dim valid As Integer = 0
             For Each fi In fis
@@ -376,9 +376,9 @@ Module modHTTP
                 xdoc.Load(Application.StartupPath & "\Complete\" & fi.Name)
                 Dim flightnodes As XmlNodeList = xdoc.SelectNodes("flightdata/flight")
                 For Each node As XmlNode In flightnodes
-                    regXML = node.Attributes.GetNamedItem("id").Value
+                    flightID = node.Attributes.GetNamedItem("id").Value
                     verify = node.ChildNodes.Item(77).InnerText
-                    uniq = regXML
+                    uniq = flightID
                     For i = 0 To 76
                         uniq &= node.ChildNodes.Item(i).InnerText
                     Next
@@ -387,8 +387,8 @@ Module modHTTP
                 Debug.Print(MD5Encrypt(uniq) & " " & verify)
                 If verify = MD5Encrypt(uniq) Then
                     valid += 1
-                    Dim filedone3 As String = Application.StartupPath & "\Complete\" & fi.Name
-                    filedone = Application.StartupPath & "\Saved\" & fi.Name
+                    Dim uploadFile As String = Application.StartupPath & "\Complete\" & fi.Name
+                    savedFile = Application.StartupPath & "\Saved\" & fi.Name
                     Dim byteData As Byte()
                     Dim uploadStream As Stream
                     Dim request As HttpWebRequest
@@ -410,27 +410,27 @@ Module modHTTP
 
                     req.AppendLine("--" & boundary) 'next
                     req.Append("Content-Disposition: form-data; name=""uploaded_file"";")
-                    req.AppendFormat("filename=""{0}""", System.IO.Path.GetFileName(filedone3))
+                    req.AppendFormat("filename=""{0}""", System.IO.Path.GetFileName(uploadFile))
                     req.AppendLine()
                     req.AppendLine("Content-Type: application/octet-stream")
                     req.AppendLine()
                     byteData = Encoding.UTF8.GetBytes(req.ToString())
                     request = CType(WebRequest.Create(url), HttpWebRequest)
                     request.ContentType = "multipart/form-data; boundary=" & boundary
-                    request.ContentLength = byteData.Length + (New FileInfo(filedone3)).Length + endbytes.Length
+                    request.ContentLength = byteData.Length + (New FileInfo(uploadFile)).Length + endbytes.Length
                     request.Method = "POST"
                     uploadStream = request.GetRequestStream
                     uploadStream.Write(byteData, 0, byteData.Length)
-                    Dim FileBytes As Byte() = My.Computer.FileSystem.ReadAllBytes(filedone3)
+                    Dim FileBytes As Byte() = My.Computer.FileSystem.ReadAllBytes(uploadFile)
                     uploadStream.Write(FileBytes, 0, FileBytes.Length)
                     uploadStream.Write(endbytes, 0, endbytes.Length)
                     uploadStream.Close()
                     request.GetResponse().Close()
-                    frmMain.TSStatus.Text = "Flight Log XML Uploaded For: " & filedone3
+                    frmMain.TSStatus.Text = "Flight Log XML Uploaded For: " & uploadFile
                     frmMain.Refresh()
-                    File.Move(filedone3, filedone)
+                    File.Move(uploadFile, savedFile)
                     req.Remove(0, req.Length)
-                    filedone3 = Application.StartupPath & "\Flights\" & regXML & ".htm"
+                    uploadFile = Application.StartupPath & "\Flights\" & flightID & ".htm"
 
                     req.AppendLine("--" & boundary) 'begin
                     req.Append("Content-Disposition: form-data; name=""user""")
@@ -448,31 +448,31 @@ Module modHTTP
 
                     req.AppendLine("--" & boundary) 'next
                     req.Append("Content-Disposition: form-data; name=""uploaded_file"";")
-                    req.AppendFormat("filename=""{0}""", System.IO.Path.GetFileName(filedone3))
+                    req.AppendFormat("filename=""{0}""", System.IO.Path.GetFileName(uploadFile))
                     req.AppendLine()
                     req.AppendLine("Content-Type: application/octet-stream")
                     req.AppendLine()
                     byteData = Encoding.UTF8.GetBytes(req.ToString())
                     request = CType(WebRequest.Create(url), HttpWebRequest)
                     request.ContentType = "multipart/form-data; boundary=" & boundary
-                    request.ContentLength = byteData.Length + (New FileInfo(filedone3)).Length + endbytes.Length
+                    request.ContentLength = byteData.Length + (New FileInfo(uploadFile)).Length + endbytes.Length
                     request.Method = "POST"
                     uploadStream = request.GetRequestStream
                     uploadStream.Write(byteData, 0, byteData.Length)
-                    Dim FileBytes2 As Byte() = My.Computer.FileSystem.ReadAllBytes(filedone3)
+                    Dim FileBytes2 As Byte() = My.Computer.FileSystem.ReadAllBytes(uploadFile)
                     uploadStream.Write(FileBytes2, 0, FileBytes2.Length)
                     uploadStream.Write(endbytes, 0, endbytes.Length)
                     uploadStream.Close()
                     uploadStream.Dispose()
                     request.GetResponse().Close()
-                    frmMain.TSStatus.Text = "Flight Log HTM Uploaded For: " & filedone3
+                    frmMain.TSStatus.Text = "Flight Log HTM Uploaded For: " & uploadFile
                     frmMain.Refresh()
                     request.Abort()
                     req.Remove(0, req.Length)
                     If valid = 1 Then
-                        LogString = regXML
+                        LogString = flightID
                     Else
-                        LogString = LogString & "|" & regXML
+                        LogString = LogString & "|" & flightID
                     End If
                     frmMain.TSStatus.Text = "Flight Upload Successful"
                 Else
@@ -495,8 +495,8 @@ Module modHTTP
         Dim filename() As String
         Dim credate() As Date
         Try
-            Dim upfights As String = ""
-            Dim tovfights As String = ""
+            Dim uploadedFlights As String = ""
+            Dim pendingFlights As String = ""
             If fis.Length > 0 Then
                 ReDim credate(0 To UBound(fis))
                 ReDim filename(0 To UBound(fis))
@@ -513,8 +513,8 @@ Module modHTTP
                     Dim flightnodes As XmlNodeList = xdoc.SelectNodes("flightdata/flight")
                     For Each node As XmlNode In flightnodes
                         Dim myid As String = node.Attributes.GetNamedItem("id").Value
-                        tovfights &= "<tr><td width='40%'>" & credate(x) & "</td>"
-                        tovfights &= "<td width='60%'><a href='" & Application.StartupPath & "/Flights/" & myid & ".htm'>FLT:" & node.ChildNodes.Item(5).InnerText & " " & _
+                        pendingFlights &= "<tr><td width='40%'>" & credate(x) & "</td>"
+                        pendingFlights &= "<td width='60%'><a href='" & Application.StartupPath & "/Flights/" & myid & ".htm'>FLT:" & node.ChildNodes.Item(5).InnerText & " " & _
                         node.ChildNodes.Item(11).InnerText & " To " & node.ChildNodes.Item(14).InnerText & " (" & node.ChildNodes.Item(8).InnerText & ")</a></td></tr>"
                     Next
                 Next
@@ -543,8 +543,8 @@ Module modHTTP
                     Dim flightnodes As XmlNodeList = xdoc.SelectNodes("flightdata/flight")
                     For Each node As XmlNode In flightnodes
                         Dim myid As String = node.Attributes.GetNamedItem("id").Value
-                        upfights &= "<tr><td width='40%'>" & credate2(x) & "</td>"
-                        upfights &= "<td width='60%'><a href='" & Application.StartupPath & "/Flights/" & myid & ".htm'>#" & node.ChildNodes.Item(5).InnerText & " " & _
+                        uploadedFlights &= "<tr><td width='40%'>" & credate2(x) & "</td>"
+                        uploadedFlights &= "<td width='60%'><a href='" & Application.StartupPath & "/Flights/" & myid & ".htm'>#" & node.ChildNodes.Item(5).InnerText & " " & _
                           node.ChildNodes.Item(11).InnerText & " -&gt; " & node.ChildNodes.Item(14).InnerText & " (" & node.ChildNodes.Item(8).InnerText & ")</a></td></tr>"
                     Next
                 Next
@@ -560,10 +560,10 @@ Module modHTTP
             llog &= "<tr><td width='350'>&nbsp;</td><td width='350'>&nbsp;</td></tr><tr><td width='350'><b>UPLOADED FLIGHTS</b></td>"
             llog &= "<td width='350'><b>FLIGHTS TO UPLOAD</b></td></tr><tr><td valign='top' width='350'>"
             llog &= "<table class='links' border='0' width='100%' id='table2' cellspacing='1' cellpadding='3'>"
-            llog &= upfights
+            llog &= uploadedFlights
             llog &= "</table></td><td valign='top' width='350'>"
             llog &= "<table class='links' border='0' width='100%' id='table3' cellspacing='1' cellpadding='3'>"
-            llog &= tovfights
+            llog &= pendingFlights
             llog &= "</table></td></tr></table></body></html>"
             If Not System.IO.Directory.Exists(Application.StartupPath & "\Flights\") Then
                 System.IO.Directory.CreateDirectory(Application.StartupPath & "\Flights\")

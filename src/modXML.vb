@@ -86,8 +86,8 @@ Module modXML
             End If
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Login XML")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Login XML")
             MsgBox("Could not connect to SKYLEDGER. Please check your internet connection and try again", MsgBoxStyle.OkCancel)
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
             Return False
@@ -174,8 +174,8 @@ Module modXML
             End If
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Login XML")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Login XML")
             MsgBox("Could not connect to SKYLEDGER. Please check your internet connection and try again", MsgBoxStyle.OkCancel)
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
             Return False
@@ -215,8 +215,8 @@ Module modXML
             frmMain.TSStatus.Text = StatusBarMessage(0)
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Tax")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Tax")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -268,8 +268,8 @@ Module modXML
             Next
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Logbook Data")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Logbook Data")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -339,8 +339,8 @@ Module modXML
             End If
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Schedule Data")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Schedule Data")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -364,8 +364,8 @@ Module modXML
                 End If
             End If
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Perform Jumpseat")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Perform Jumpseat")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -386,7 +386,7 @@ Module modXML
             Next
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
+            Dim errLogger As ErrorLogger = New ErrorLogger
             If MsgBox("Could Not Connect To SKYLEDGER Please Try To Start This Flight Again With An Active Internet Connection", MsgBoxStyle.OkOnly) = MsgBoxResult.Ok Then
                 frmMain.tcACARS.Visible = False
                 frmMain.pnlPreFlight.Visible = False
@@ -418,8 +418,8 @@ Module modXML
                 End If
             Next
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Weather")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Weather")
         End Try
     End Function
 
@@ -463,8 +463,8 @@ Module modXML
             End If
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Booked")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Booked")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -483,8 +483,8 @@ Module modXML
             Next
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab De Nav")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab De Nav")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
@@ -503,8 +503,8 @@ Module modXML
             Next
             Return True
         Catch ex As Exception
-            Dim frmnewerrorlogger As ErrorLogger = New ErrorLogger
-            frmnewerrorlogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Ar Nav")
+            Dim errLogger As ErrorLogger = New ErrorLogger
+            errLogger.WriteToErrorLog(ex.Message, ex.StackTrace, "Grab Ar Nav")
             frmMain.TSStatus.Text += " !! Errors occured please check error log !!"
         End Try
     End Function
