@@ -13,12 +13,10 @@ Partial Public Class frmMain
         'If you got here, then you've landed
 
         Dim BlkInTime As String = ""
-        Dim status As Boolean
 
         ' When the simulator read fails, nothing on the display changes and block-in is not
         ' checked on this tick. CheckRadio(1) below still runs.
-        status = FSUIPC_Process_All()
-        If status = True Then
+        If FSUIPC_Process_All() = True Then
 
             ' Fuel onboard is current gross weight minus zero-fuel weight. Example: with 20000
             ' loaded, CLW 150000 and ZFW 135000, 15000 is onboard, so 5000 was burned.

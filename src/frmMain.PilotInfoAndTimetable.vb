@@ -14,7 +14,7 @@ Partial Public Class frmMain
         Cursor = Cursors.WaitCursor
 
         Try
-            Dim t, td, ti As String
+            Dim td, ti As String
             Dim i As Integer
 
             DGVTransactions.Rows.Clear()

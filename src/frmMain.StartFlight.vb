@@ -88,15 +88,15 @@ Partial Public Class frmMain
                         ' Each class fills its seat count by a percentage share (the 0.01 turns 0
                         ' to 100 into a fraction). Math.Round rounds halves to the even number, so
                         ' 5 seats at 50% gives 2 passengers but 15 seats at 50% gives 8.
-                        myFlight.fcpax = CInt(Math.Round(mySchedule(i).fcseats * (CDbl(FlightShare(0)) * 0.01), 0))
-                        myFlight.bcpax = CInt(Math.Round(mySchedule(i).bcseats * (CDbl(FlightShare(1)) * 0.01), 0))
-                        myFlight.ecpax = CInt(Math.Round(mySchedule(i).ecseats * (CDbl(FlightShare(2)) * 0.01), 0))
+                        myFlight.fcpax = CInt(Math.Round(mySchedule(i).fcseats * (FlightShare(0) * 0.01), 0))
+                        myFlight.bcpax = CInt(Math.Round(mySchedule(i).bcseats * (FlightShare(1) * 0.01), 0))
+                        myFlight.ecpax = CInt(Math.Round(mySchedule(i).ecseats * (FlightShare(2) * 0.01), 0))
                         ' Passenger weight is taken out of the scheduled cargo allowance before
                         ' the cargo share is applied. With 100 passengers: 100 * 185 = 18500;
                         ' 30000 cargo leaves 11500, and an 80% share loads 9200.
                         PaxWeight = (myFlight.fcpax + myFlight.bcpax + myFlight.ecpax) * 185
                         myFlight.cargo = mySchedule(i).cargo - PaxWeight
-                        myFlight.cargo = CInt(Math.Round(myFlight.cargo * (CDbl(FlightShare(3)) * 0.01), 0))
+                        myFlight.cargo = CInt(Math.Round(myFlight.cargo * (FlightShare(3) * 0.01), 0))
                         ' When passenger weight exceeds the scheduled cargo, the result is
                         ' negative and is held at zero, so CarWeight and cargo revenue are never
                         ' below zero.
@@ -112,7 +112,7 @@ Partial Public Class frmMain
                         myFlight.ecpax = 0
                         ' Cargo flights carry no passengers, so the whole scheduled cargo is
                         ' scaled by the cargo share with nothing subtracted.
-                        myFlight.cargo = CInt(Math.Round(mySchedule(i).cargo * (CDbl(FlightShare(3)) * 0.01), 0))
+                        myFlight.cargo = CInt(Math.Round(mySchedule(i).cargo * (FlightShare(3) * 0.01), 0))
                         If myFlight.cargo < 0 Then
                             myFlight.cargo = 0
                             CarWeight = myFlight.cargo
@@ -123,10 +123,10 @@ Partial Public Class frmMain
                     ' Revenue per class is passengers (or cargo weight) times the ticket rate,
                     ' rounded to cents. Cargo flights get zero passenger revenue because their
                     ' counts were set to 0.
-                    myFlight.fcrev = Math.Round(CDec(myFlight.fcpax) * mySchedule(i).fctick, 2)
-                    myFlight.bcrev = Math.Round(CDec(myFlight.bcpax) * mySchedule(i).bctick, 2)
-                    myFlight.ecrev = Math.Round(CDec(myFlight.ecpax) * mySchedule(i).ectick, 2)
-                    myFlight.crev = Math.Round(CDec(myFlight.cargo) * mySchedule(i).ctick, 2)
+                    myFlight.fcrev = Math.Round(myFlight.fcpax * mySchedule(i).fctick, 2)
+                    myFlight.bcrev = Math.Round(myFlight.bcpax * mySchedule(i).bctick, 2)
+                    myFlight.ecrev = Math.Round(myFlight.ecpax * mySchedule(i).ectick, 2)
+                    myFlight.crev = Math.Round(myFlight.cargo * mySchedule(i).ctick, 2)
                     myFlight.asm = mySchedule(i).asm
                     myFlight.etime = mySchedule(i).etime
                     myFlight.emiles = mySchedule(i).emiles

@@ -370,7 +370,7 @@ Partial Public Class frmMain
                     End If
 
                     'Verify G Forces
-                    If Convert.ToDouble(mySimData.sim_gforce) > 2 Or mySimData.sim_gforce < 0 Then
+                    If mySimData.sim_gforce > 2 Or mySimData.sim_gforce < 0 Then
                         If GForceCheck = False Then
                             Select Case myFlight.f_type
                                 Case "SP"
@@ -628,14 +628,14 @@ Partial Public Class frmMain
                     If CalcCosts() = True Then
 
                         'Find highest G Forces
-                        If Convert.ToDouble(mySimData.sim_gforce) > MaxGForce Then
+                        If mySimData.sim_gforce > MaxGForce Then
                             ' The extreme g values are updated only on ticks when CalcCosts
                             ' returns True.
-                            MaxGForce = Convert.ToDouble(mySimData.sim_gforce)
+                            MaxGForce = mySimData.sim_gforce
                         End If
 
-                        If Convert.ToDouble(mySimData.sim_gforce) < MinGForce Then
-                            MinGForce = Convert.ToDouble(mySimData.sim_gforce)
+                        If mySimData.sim_gforce < MinGForce Then
+                            MinGForce = mySimData.sim_gforce
                         End If
 
                         'Write to form

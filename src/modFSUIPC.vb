@@ -233,10 +233,10 @@ Module modFSUIPC
             ' Metres to feet, as radio altitude and vertical speed below: 1000 gives 3281.
             mySimData.sim_altitude = CInt(Math.Round((altitude.Value) * 3.28084, 0))
             'Longitude and Latitude
-            mySimData.sim_latitude = CDbl(latitude.Value * 90D / (10001750D * 65536D * 65536D))
+            mySimData.sim_latitude = latitude.Value * 90D / (10001750D * 65536D * 65536D)
             ' 65536^4 is 2^64, so a raw 2^62 gives 90 degrees and a negative raw value gives a
             ' western longitude.
-            mySimData.sim_longitude = CDbl(longitude.Value * 360D / (65536D * 65536D * 65536D * 65536D))
+            mySimData.sim_longitude = longitude.Value * 360D / (65536D * 65536D * 65536D * 65536D)
             ' Divided by 128, so a raw 12800 gives 100.
             mySimData.sim_ias = CInt(Math.Round(ias.Value / 128))
             mySimData.sim_tas = CInt(Math.Round(tas.Value / 128))
@@ -249,7 +249,7 @@ Module modFSUIPC
             mySimData.sim_at_mach = apmach.Value
             ' magvar is a signed Short, so a raw 16384 gives 90 degrees and negative values give
             ' negative variation.
-            Dim magv As Double = CDbl(magvar.Value * 360D / 65536D)
+            Dim magv As Double = magvar.Value * 360D / 65536D
             ' Integer is signed, so a raw value above 2^31 reads as negative and gives -180..0
             ' degrees. A raw 2^30 gives 90.
             mySimData.sim_hdg = CInt(Math.Round(heading.Value * 360D / 4294967296D, 0))
@@ -452,10 +452,10 @@ Module modFSUIPC
             End If
 
             If wtd = 0 Then
-                engone.Value = CShort(0)
-                engtwo.Value = CShort(0)
-                engthree.Value = CShort(0)
-                engfour.Value = CShort(0)
+                engone.Value = 0
+                engtwo.Value = 0
+                engthree.Value = 0
+                engfour.Value = 0
                 ' The first Process only read the group. This second Process sends the four zero
                 ' writes; without it they would wait until the next "engines" Process. wtd 0
                 ' returns True whatever the engines read.
@@ -562,8 +562,8 @@ Module modFSUIPC
         'Read the status of the World (planeLoaded item)
         Try
             FSUIPCConnection.Process()
-            mySimData.sim_latitude = CDbl(latitude.Value * 90D / (10001750D * 65536D * 65536D))
-            mySimData.sim_longitude = CDbl(longitude.Value * 360D / (65536D * 65536D * 65536D * 65536D))
+            mySimData.sim_latitude = latitude.Value * 90D / (10001750D * 65536D * 65536D)
+            mySimData.sim_longitude = longitude.Value * 360D / (65536D * 65536D * 65536D * 65536D)
             mySimData.sim_ac_loaded = acsimname.Value
             If pready.Value = 0 Then
                 Return True
@@ -708,7 +708,7 @@ Module modFSUIPC
             LandCheck = False
             ' Fuel is the current weight minus zero-fuel weight, so clw 150000 and zfw 120000 give
             ' 30000.
-            myFlight.fuel_loaded = CInt(mySimData.sim_clw - mySimData.sim_zfw)
+            myFlight.fuel_loaded = mySimData.sim_clw - mySimData.sim_zfw
             ChkAlt = mySimData.sim_altitude
             myFlight.GearStatus = mySimData.sim_gear_status
             myFlight.FlapStatus = mySimData.sim_cur_flaps
@@ -755,7 +755,7 @@ Module modFSUIPC
             Else
                 frmMain.TSPosition.Text = "Last Position Update: Error Sending Update"
             End If
-            myFlight.acflown = CStr(mySimData.sim_ac_loaded)
+            myFlight.acflown = mySimData.sim_ac_loaded
             myFlight.pilot_rating = 100
             Return True
 
@@ -773,7 +773,7 @@ Module modFSUIPC
 
         Try
             If FSUIPC_Process_All() Then
-                myFlight.fuel_loaded = CInt((mySimData.sim_clw - mySimData.sim_zfw))
+                myFlight.fuel_loaded = mySimData.sim_clw - mySimData.sim_zfw
                 Return True
             End If
 
@@ -844,7 +844,7 @@ Module modFSUIPC
             msgtitle.Value = "IXLETEC Message" & Chr(0)
             fsmsg.Value = Msg & Chr(0)
             ' The display time is written as a Short. Here it is 10.
-            msgtime.Value = CShort(10)
+            msgtime.Value = 10
             FSUIPCConnection.Process()
             Return True
 

@@ -12,7 +12,6 @@ Module modHTTP
         Dim requestData As Byte()
         Dim request_str As System.Text.StringBuilder
         Dim sendStream As Stream = Nothing
-        Dim reader As StreamReader
         Dim postRequest As HttpWebRequest
         Dim postResponse As HttpWebResponse = Nothing
         Try
@@ -35,7 +34,6 @@ Module modHTTP
             End Try
             Try
                 postResponse = CType(postRequest.GetResponse, System.Net.HttpWebResponse)
-                reader = New StreamReader(postResponse.GetResponseStream())
                 Return True
             Catch e As Exception
                 Dim el As New ErrorLogger
@@ -55,7 +53,6 @@ Module modHTTP
         Dim requestData As Byte()
         Dim request_str As System.Text.StringBuilder
         Dim sendStream As Stream = Nothing
-        Dim reader As StreamReader
         Dim postRequest As HttpWebRequest
         Dim postResponse As HttpWebResponse = Nothing
 
@@ -110,7 +107,6 @@ Module modHTTP
         End Try
         Try
             postResponse = CType(postRequest.GetResponse, System.Net.HttpWebResponse)
-            reader = New StreamReader(postResponse.GetResponseStream())
             Return True
         Catch e As Exception
             frmMain.TSPosition.Text = "Last Position Update: Could Not Connect To FLIGHTREPORTS"
@@ -126,7 +122,6 @@ Module modHTTP
         Dim dstring As String
         Dim result As Boolean
         Dim regXML As String
-        Dim templength As Integer
         Dim tempvar() As String
         Dim FilePath As String
         Dim mXMLString As String
@@ -139,22 +134,22 @@ Module modHTTP
             frmMain.TSStatus.Text = "Generating Flight File....."
             frmMain.Refresh()
             tempdate = Date.Now
-            dstring = CStr(tempdate.Month) & "/" & CStr(tempdate.Day) & "/" & CStr(tempdate.Year) & " " & CStr(tempdate.Hour) & ":" & CStr(tempdate.Minute)
+            dstring = tempdate.Month & "/" & tempdate.Day & "/" & tempdate.Year & " " & tempdate.Hour & ":" & tempdate.Minute
             FilePath = Application.StartupPath & "/Complete/" & PosID & ".xml"
             mXMLString = "<?xml version='1.0' encoding='UTF-8'?>"
             regXML = PosID
             mXMLString = mXMLString & "<flightdata>"
             mXMLString = mXMLString & "<flight id='" & PosID & "'>"
-            regXML = regXML & CStr(myPilotData.pilot_id)
-            mXMLString = mXMLString & "<pilotid>" & CStr(myPilotData.pilot_id) & "</pilotid>"
-            regXML = regXML & CStr(myVAData.va_id)
-            mXMLString = mXMLString & "<vaid>" & CStr(myVAData.va_id) & "</vaid>"
-            regXML = regXML & CStr(myFlight.fleet_id)
-            mXMLString = mXMLString & "<fleetid>" & CStr(myFlight.fleet_id) & "</fleetid>"
-            regXML = regXML & CStr(myFlight.sch_id)
-            mXMLString = mXMLString & "<schid>" & CStr(myFlight.sch_id) & "</schid>"
-            regXML = regXML & CStr(myFlight.hub_id)
-            mXMLString = mXMLString & "<hubid>" & CStr(myFlight.hub_id) & "</hubid>"
+            regXML = regXML & myPilotData.pilot_id
+            mXMLString = mXMLString & "<pilotid>" & myPilotData.pilot_id & "</pilotid>"
+            regXML = regXML & myVAData.va_id
+            mXMLString = mXMLString & "<vaid>" & myVAData.va_id & "</vaid>"
+            regXML = regXML & myFlight.fleet_id
+            mXMLString = mXMLString & "<fleetid>" & myFlight.fleet_id & "</fleetid>"
+            regXML = regXML & myFlight.sch_id
+            mXMLString = mXMLString & "<schid>" & myFlight.sch_id & "</schid>"
+            regXML = regXML & myFlight.hub_id
+            mXMLString = mXMLString & "<hubid>" & myFlight.hub_id & "</hubid>"
             regXML = regXML & myFlight.flightnum
             mXMLString = mXMLString & "<fltnum>" & HtmlEncode(myFlight.flightnum) & "</fltnum>"
             regXML = regXML & myPilotData.pilot_an
@@ -205,103 +200,103 @@ Module modHTTP
             mXMLString = mXMLString & "<blockon>" & myFlight.block_on & "</blockon>"
             regXML = regXML & myFlight.block_in
             mXMLString = mXMLString & "<blockin>" & myFlight.block_in & "</blockin>"
-            regXML = regXML & CStr(myFlight.fcpax)
-            mXMLString = mXMLString & "<fcpax>" & CStr(myFlight.fcpax) & "</fcpax>"
-            regXML = regXML & CStr(myFlight.bcpax)
-            mXMLString = mXMLString & "<bcpax>" & CStr(myFlight.bcpax) & "</bcpax>"
-            regXML = regXML & CStr(myFlight.ecpax)
-            mXMLString = mXMLString & "<ecpax>" & CStr(myFlight.ecpax) & "</ecpax>"
-            regXML = regXML & CStr(myFlight.cargo)
-            mXMLString = mXMLString & "<cargo>" & CStr(myFlight.cargo) & "</cargo>"
-            regXML = regXML & CStr(myFlight.fcrev)
-            mXMLString = mXMLString & "<fcrev>" & CStr(myFlight.fcrev) & "</fcrev>"
-            regXML = regXML & CStr(myFlight.bcrev)
-            mXMLString = mXMLString & "<bcrev>" & CStr(myFlight.bcrev) & "</bcrev>"
-            regXML = regXML & CStr(myFlight.ecrev)
-            mXMLString = mXMLString & "<ecrev>" & CStr(myFlight.ecrev) & "</ecrev>"
-            regXML = regXML & CStr(myFlight.crev)
-            mXMLString = mXMLString & "<crev>" & CStr(myFlight.crev) & "</crev>"
-            regXML = regXML & CStr(myFlight.asm)
-            mXMLString = mXMLString & "<asm>" & CStr(myFlight.asm) & "</asm>"
-            regXML = regXML & CStr(myFlight.f_hours)
-            mXMLString = mXMLString & "<fhours>" & CStr(myFlight.f_hours) & "</fhours>"
-            regXML = regXML & CStr(myFlight.f_miles)
-            mXMLString = mXMLString & "<fmiles>" & CStr(myFlight.f_miles) & "</fmiles>"
+            regXML = regXML & myFlight.fcpax
+            mXMLString = mXMLString & "<fcpax>" & myFlight.fcpax & "</fcpax>"
+            regXML = regXML & myFlight.bcpax
+            mXMLString = mXMLString & "<bcpax>" & myFlight.bcpax & "</bcpax>"
+            regXML = regXML & myFlight.ecpax
+            mXMLString = mXMLString & "<ecpax>" & myFlight.ecpax & "</ecpax>"
+            regXML = regXML & myFlight.cargo
+            mXMLString = mXMLString & "<cargo>" & myFlight.cargo & "</cargo>"
+            regXML = regXML & myFlight.fcrev
+            mXMLString = mXMLString & "<fcrev>" & myFlight.fcrev & "</fcrev>"
+            regXML = regXML & myFlight.bcrev
+            mXMLString = mXMLString & "<bcrev>" & myFlight.bcrev & "</bcrev>"
+            regXML = regXML & myFlight.ecrev
+            mXMLString = mXMLString & "<ecrev>" & myFlight.ecrev & "</ecrev>"
+            regXML = regXML & myFlight.crev
+            mXMLString = mXMLString & "<crev>" & myFlight.crev & "</crev>"
+            regXML = regXML & myFlight.asm
+            mXMLString = mXMLString & "<asm>" & myFlight.asm & "</asm>"
+            regXML = regXML & myFlight.f_hours
+            mXMLString = mXMLString & "<fhours>" & myFlight.f_hours & "</fhours>"
+            regXML = regXML & myFlight.f_miles
+            mXMLString = mXMLString & "<fmiles>" & myFlight.f_miles & "</fmiles>"
             regXML = regXML & dstring
             mXMLString = mXMLString & "<fdate>" & dstring & "</fdate>"
             tempvar = Split(myFlight.sch_type, "-")
             regXML = regXML & tempvar(0)
             mXMLString = mXMLString & "<stype>" & HtmlEncode(tempvar(0)) & "</stype>"
-            regXML = regXML & CStr(myFlight.labor)
-            mXMLString = mXMLString & "<labor>" & CStr(myFlight.labor) & "</labor>"
-            regXML = regXML & CStr(myFlight.airframe)
-            mXMLString = mXMLString & "<airframe>" & CStr(myFlight.airframe) & "</airframe>"
-            regXML = regXML & CStr(myFlight.terminal)
-            mXMLString = mXMLString & "<terminal>" & CStr(myFlight.terminal) & "</terminal>"
-            regXML = regXML & CStr(myFlight.proserv)
-            mXMLString = mXMLString & "<proserv>" & CStr(myFlight.proserv) & "</proserv>"
-            regXML = regXML & CStr(myFlight.food)
-            mXMLString = mXMLString & "<food>" & CStr(myFlight.food) & "</food>"
-            regXML = regXML & CStr(myFlight.landingfee)
-            mXMLString = mXMLString & "<landfee>" & CStr(myFlight.landingfee) & "</landfee>"
-            regXML = regXML & CStr(myFlight.maint)
-            mXMLString = mXMLString & "<maint>" & CStr(myFlight.maint) & "</maint>"
-            regXML = regXML & CStr(myFlight.acinsur)
-            mXMLString = mXMLString & "<acinsur>" & CStr(myFlight.acinsur) & "</acinsur>"
-            regXML = regXML & CStr(myFlight.nonacinsur)
-            mXMLString = mXMLString & "<nonacinsur>" & CStr(myFlight.nonacinsur) & "</nonacinsur>"
-            regXML = regXML & CStr(myFlight.commissions)
-            mXMLString = mXMLString & "<commissions>" & CStr(myFlight.commissions) & "</commissions>"
-            regXML = regXML & CStr(myFlight.communications)
-            mXMLString = mXMLString & "<communications>" & CStr(myFlight.communications) & "</communications>"
-            regXML = regXML & CStr(myFlight.advert)
-            mXMLString = mXMLString & "<advert>" & CStr(myFlight.advert) & "</advert>"
-            regXML = regXML & CStr(myFlight.utilities)
-            mXMLString = mXMLString & "<utilities>" & CStr(myFlight.utilities) & "</utilities>"
-            regXML = regXML & CStr(myFlight.otherops)
-            mXMLString = mXMLString & "<otherops>" & CStr(myFlight.otherops) & "</otherops>"
-            regXML = regXML & CStr(myFlight.transport)
-            mXMLString = mXMLString & "<transport>" & CStr(myFlight.transport) & "</transport>"
-            regXML = regXML & CStr(myFlight.tax_fare)
-            mXMLString = mXMLString & "<taxfare>" & CStr(myFlight.tax_fare) & "</taxfare>"
-            regXML = regXML & CStr(myFlight.tax_segment)
-            mXMLString = mXMLString & "<taxsegment>" & CStr(myFlight.tax_segment) & "</taxsegment>"
-            regXML = regXML & CStr(myFlight.tax_security)
-            mXMLString = mXMLString & "<taxsecurity>" & CStr(myFlight.tax_security) & "</taxsecurity>"
-            regXML = regXML & CStr(myFlight.tax_facility)
-            mXMLString = mXMLString & "<taxfacility>" & CStr(myFlight.tax_facility) & "</taxfacility>"
-            regXML = regXML & CStr(myFlight.tax_cargo)
-            mXMLString = mXMLString & "<taxcargo>" & CStr(myFlight.tax_cargo) & "</taxcargo>"
-            regXML = regXML & CStr(myFlight.flight_gross)
-            mXMLString = mXMLString & "<flightgross>" & CStr(myFlight.flight_gross) & "</flightgross>"
-            regXML = regXML & CStr(myFlight.flight_net)
-            mXMLString = mXMLString & "<flightnet>" & CStr(myFlight.flight_net) & "</flightnet>"
-            regXML = regXML & CStr(myFlight.fuel_loaded)
-            mXMLString = mXMLString & "<fuelloaded>" & CStr(myFlight.fuel_loaded) & "</fuelloaded>"
-            regXML = regXML & CStr(myFlight.fuel_burned)
-            mXMLString = mXMLString & "<fuelburned>" & CStr(myFlight.fuel_burned) & "</fuelburned>"
-            regXML = regXML & CStr(myFlight.fuel_cost)
-            mXMLString = mXMLString & "<fuelcost>" & CStr(myFlight.fuel_cost) & "</fuelcost>"
-            regXML = regXML & CStr(myFlight.pilot_pay)
-            mXMLString = mXMLString & "<pilotpay>" & CStr(myFlight.pilot_pay) & "</pilotpay>"
-            regXML = regXML & CStr(myFlight.ap_master)
-            mXMLString = mXMLString & "<apmaster>" & CStr(myFlight.ap_master) & "</apmaster>"
-            regXML = regXML & CStr(myFlight.ap_nav)
-            mXMLString = mXMLString & "<apnav>" & CStr(myFlight.ap_nav) & "</apnav>"
-            regXML = regXML & CStr(myFlight.ap_hdg)
-            mXMLString = mXMLString & "<aphdg>" & CStr(myFlight.ap_hdg) & "</aphdg>"
-            regXML = regXML & CStr(myFlight.ap_alt)
-            mXMLString = mXMLString & "<apalt>" & CStr(myFlight.ap_alt) & "</apalt>"
-            regXML = regXML & CStr(myFlight.at_arm)
-            mXMLString = mXMLString & "<atarm>" & CStr(myFlight.at_arm) & "</atarm>"
-            regXML = regXML & CStr(myFlight.at_ias)
-            mXMLString = mXMLString & "<atias>" & CStr(myFlight.at_ias) & "</atias>"
-            regXML = regXML & CStr(myFlight.at_mach)
-            mXMLString = mXMLString & "<atmach>" & CStr(myFlight.at_mach) & "</atmach>"
-            regXML = regXML & CStr(myFlight.land_rate)
-            mXMLString = mXMLString & "<landrate>" & CStr(myFlight.land_rate) & "</landrate>"
-            regXML = regXML & CStr(myFlight.land_speed)
-            mXMLString = mXMLString & "<landspeed>" & CStr(myFlight.land_speed) & "</landspeed>"
+            regXML = regXML & myFlight.labor
+            mXMLString = mXMLString & "<labor>" & myFlight.labor & "</labor>"
+            regXML = regXML & myFlight.airframe
+            mXMLString = mXMLString & "<airframe>" & myFlight.airframe & "</airframe>"
+            regXML = regXML & myFlight.terminal
+            mXMLString = mXMLString & "<terminal>" & myFlight.terminal & "</terminal>"
+            regXML = regXML & myFlight.proserv
+            mXMLString = mXMLString & "<proserv>" & myFlight.proserv & "</proserv>"
+            regXML = regXML & myFlight.food
+            mXMLString = mXMLString & "<food>" & myFlight.food & "</food>"
+            regXML = regXML & myFlight.landingfee
+            mXMLString = mXMLString & "<landfee>" & myFlight.landingfee & "</landfee>"
+            regXML = regXML & myFlight.maint
+            mXMLString = mXMLString & "<maint>" & myFlight.maint & "</maint>"
+            regXML = regXML & myFlight.acinsur
+            mXMLString = mXMLString & "<acinsur>" & myFlight.acinsur & "</acinsur>"
+            regXML = regXML & myFlight.nonacinsur
+            mXMLString = mXMLString & "<nonacinsur>" & myFlight.nonacinsur & "</nonacinsur>"
+            regXML = regXML & myFlight.commissions
+            mXMLString = mXMLString & "<commissions>" & myFlight.commissions & "</commissions>"
+            regXML = regXML & myFlight.communications
+            mXMLString = mXMLString & "<communications>" & myFlight.communications & "</communications>"
+            regXML = regXML & myFlight.advert
+            mXMLString = mXMLString & "<advert>" & myFlight.advert & "</advert>"
+            regXML = regXML & myFlight.utilities
+            mXMLString = mXMLString & "<utilities>" & myFlight.utilities & "</utilities>"
+            regXML = regXML & myFlight.otherops
+            mXMLString = mXMLString & "<otherops>" & myFlight.otherops & "</otherops>"
+            regXML = regXML & myFlight.transport
+            mXMLString = mXMLString & "<transport>" & myFlight.transport & "</transport>"
+            regXML = regXML & myFlight.tax_fare
+            mXMLString = mXMLString & "<taxfare>" & myFlight.tax_fare & "</taxfare>"
+            regXML = regXML & myFlight.tax_segment
+            mXMLString = mXMLString & "<taxsegment>" & myFlight.tax_segment & "</taxsegment>"
+            regXML = regXML & myFlight.tax_security
+            mXMLString = mXMLString & "<taxsecurity>" & myFlight.tax_security & "</taxsecurity>"
+            regXML = regXML & myFlight.tax_facility
+            mXMLString = mXMLString & "<taxfacility>" & myFlight.tax_facility & "</taxfacility>"
+            regXML = regXML & myFlight.tax_cargo
+            mXMLString = mXMLString & "<taxcargo>" & myFlight.tax_cargo & "</taxcargo>"
+            regXML = regXML & myFlight.flight_gross
+            mXMLString = mXMLString & "<flightgross>" & myFlight.flight_gross & "</flightgross>"
+            regXML = regXML & myFlight.flight_net
+            mXMLString = mXMLString & "<flightnet>" & myFlight.flight_net & "</flightnet>"
+            regXML = regXML & myFlight.fuel_loaded
+            mXMLString = mXMLString & "<fuelloaded>" & myFlight.fuel_loaded & "</fuelloaded>"
+            regXML = regXML & myFlight.fuel_burned
+            mXMLString = mXMLString & "<fuelburned>" & myFlight.fuel_burned & "</fuelburned>"
+            regXML = regXML & myFlight.fuel_cost
+            mXMLString = mXMLString & "<fuelcost>" & myFlight.fuel_cost & "</fuelcost>"
+            regXML = regXML & myFlight.pilot_pay
+            mXMLString = mXMLString & "<pilotpay>" & myFlight.pilot_pay & "</pilotpay>"
+            regXML = regXML & myFlight.ap_master
+            mXMLString = mXMLString & "<apmaster>" & myFlight.ap_master & "</apmaster>"
+            regXML = regXML & myFlight.ap_nav
+            mXMLString = mXMLString & "<apnav>" & myFlight.ap_nav & "</apnav>"
+            regXML = regXML & myFlight.ap_hdg
+            mXMLString = mXMLString & "<aphdg>" & myFlight.ap_hdg & "</aphdg>"
+            regXML = regXML & myFlight.ap_alt
+            mXMLString = mXMLString & "<apalt>" & myFlight.ap_alt & "</apalt>"
+            regXML = regXML & myFlight.at_arm
+            mXMLString = mXMLString & "<atarm>" & myFlight.at_arm & "</atarm>"
+            regXML = regXML & myFlight.at_ias
+            mXMLString = mXMLString & "<atias>" & myFlight.at_ias & "</atias>"
+            regXML = regXML & myFlight.at_mach
+            mXMLString = mXMLString & "<atmach>" & myFlight.at_mach & "</atmach>"
+            regXML = regXML & myFlight.land_rate
+            mXMLString = mXMLString & "<landrate>" & myFlight.land_rate & "</landrate>"
+            regXML = regXML & myFlight.land_speed
+            mXMLString = mXMLString & "<landspeed>" & myFlight.land_speed & "</landspeed>"
             regXML = regXML & myFlight.tovis
             mXMLString = mXMLString & "<tovis>" & myFlight.tovis & "</tovis>"
             regXML = regXML & myFlight.toweather
@@ -315,17 +310,15 @@ Module modHTTP
             regXML = regXML & myFlight.penalty_rating
             mXMLString = mXMLString & "<penaltyrate>" & myFlight.penalty_rating & "</penaltyrate>"
             If myFlight.penalty_type.Length > 0 Then
-                templength = myFlight.penalty_type.Length
-                myFlight.penalty_type = myFlight.penalty_type.Substring(0, templength - 1)
+                myFlight.penalty_type = myFlight.penalty_type.Substring(0, myFlight.penalty_type.Length - 1)
             End If
             If myFlight.penalty_maint.Length > 0 Then
-                templength = myFlight.penalty_maint.Length
-                myFlight.penalty_maint = myFlight.penalty_maint.Substring(0, templength - 1)
+                myFlight.penalty_maint = myFlight.penalty_maint.Substring(0, myFlight.penalty_maint.Length - 1)
             End If
             regXML = regXML & myFlight.penalty_type & "|" & myFlight.penalty_maint
             mXMLString = mXMLString & "<penaltymaint>" & myFlight.penalty_type & "|" & myFlight.penalty_maint & "</penaltymaint>"
-            regXML = regXML & CStr(myFlight.pilot_rating)
-            mXMLString = mXMLString & "<pilotrating>" & CStr(myFlight.pilot_rating) & "</pilotrating>"
+            regXML = regXML & myFlight.pilot_rating
+            mXMLString = mXMLString & "<pilotrating>" & myFlight.pilot_rating & "</pilotrating>"
             regXML = regXML & "VERIFY_SALT_PLACEHOLDER"
             regXML = MD5Encrypt(regXML)
             mXMLString = mXMLString & "<verify>" & regXML & "</verify>"

@@ -28,36 +28,36 @@ Module modXML
                 myPilotData.pilot_un = user
                 myPilotData.pilot_pw = pass
                 myPilotData.pilot_id = CInt(node.ChildNodes.Item(0).InnerText)
-                myPilotData.pilot_an = CStr(node.ChildNodes.Item(1).InnerText)
+                myPilotData.pilot_an = node.ChildNodes.Item(1).InnerText
                 myPilotData.pilot_ab = CDec(node.ChildNodes.Item(2).InnerText)
-                myPilotData.pilot_fn = CStr(node.ChildNodes.Item(3).InnerText)
-                myPilotData.pilot_ln = CStr(node.ChildNodes.Item(4).InnerText)
-                myPilotData.pilot_cs = CStr(node.ChildNodes.Item(5).InnerText)
-                myPilotData.pilot_st = CStr(node.ChildNodes.Item(6).InnerText)
+                myPilotData.pilot_fn = node.ChildNodes.Item(3).InnerText
+                myPilotData.pilot_ln = node.ChildNodes.Item(4).InnerText
+                myPilotData.pilot_cs = node.ChildNodes.Item(5).InnerText
+                myPilotData.pilot_st = node.ChildNodes.Item(6).InnerText
                 myPilotData.pilot_th = CDec(node.ChildNodes.Item(7).InnerText)
                 myPilotData.pilot_mh = CDec(node.ChildNodes.Item(8).InnerText)
                 myPilotData.pilot_tf = CInt(node.ChildNodes.Item(9).InnerText)
                 myPilotData.pilot_mf = CInt(node.ChildNodes.Item(10).InnerText)
                 myPilotData.pilot_rating = CDec(node.ChildNodes.Item(11).InnerText)
-                myPilotData.pilot_lo = CStr(node.ChildNodes.Item(12).InnerText)
+                myPilotData.pilot_lo = node.ChildNodes.Item(12).InnerText
                 myPilotData.pilot_passengers = CInt(node.ChildNodes.Item(13).InnerText)
                 myPilotData.pilot_cargo = CInt(node.ChildNodes.Item(14).InnerText)
                 myPilotData.pilot_rankid = CInt(node.ChildNodes.Item(15).InnerText)
-                myPilotData.pilot_rankname = CStr(node.ChildNodes.Item(16).InnerText)
+                myPilotData.pilot_rankname = node.ChildNodes.Item(16).InnerText
                 myPilotData.pilot_salary = CDec(node.ChildNodes.Item(17).InnerText)
                 myPilotData.pilot_othrs = CInt(node.ChildNodes.Item(18).InnerText)
-                myPilotData.pilot_certs = CStr(node.ChildNodes.Item(19).InnerText)
+                myPilotData.pilot_certs = node.ChildNodes.Item(19).InnerText
                 myPilotData.pilot_hubid = CInt(node.ChildNodes.Item(20).InnerText)
-                myPilotData.pilot_hubicao = CStr(node.ChildNodes.Item(21).InnerText)
-                myPilotData.pilot_hubname = CStr(node.ChildNodes.Item(22).InnerText)
+                myPilotData.pilot_hubicao = node.ChildNodes.Item(21).InnerText
+                myPilotData.pilot_hubname = node.ChildNodes.Item(22).InnerText
             Next
             nList = doc.SelectNodes("/login/vairline")
             For Each node In nList
                 myVAData.va_id = CInt(node.ChildNodes.Item(0).InnerText)
-                myVAData.va_name = CStr(node.ChildNodes.Item(1).InnerText)
-                myVAData.va_pre = CStr(node.ChildNodes.Item(2).InnerText)
-                myVAData.va_ceo = CStr(node.ChildNodes.Item(3).InnerText)
-                myVAData.va_url = CStr(node.ChildNodes.Item(4).InnerText)
+                myVAData.va_name = node.ChildNodes.Item(1).InnerText
+                myVAData.va_pre = node.ChildNodes.Item(2).InnerText
+                myVAData.va_ceo = node.ChildNodes.Item(3).InnerText
+                myVAData.va_url = node.ChildNodes.Item(4).InnerText
                 myVAData.va_rating = CDec(node.ChildNodes.Item(5).InnerText)
                 myVAData.op_last_dest = CByte(node.ChildNodes.Item(6).InnerText)
                 myVAData.op_lock_flts = CByte(node.ChildNodes.Item(7).InnerText)
@@ -77,9 +77,9 @@ Module modXML
                 nList = doc.SelectNodes("/login/transactions/transaction")
                 For Each node In nList
                     myTransactions(i).trans_id = CInt(node.ChildNodes.Item(0).InnerText)
-                    myTransactions(i).trans_type = CStr(node.ChildNodes.Item(1).InnerText)
+                    myTransactions(i).trans_type = node.ChildNodes.Item(1).InnerText
                     myTransactions(i).trans_amount = CDec(node.ChildNodes.Item(2).InnerText)
-                    myTransactions(i).trans_disc = CStr(node.ChildNodes.Item(3).InnerText)
+                    myTransactions(i).trans_disc = node.ChildNodes.Item(3).InnerText
                     myTransactions(i).trans_date = CInt(node.ChildNodes.Item(4).InnerText)
                     i += 1
                 Next
@@ -118,7 +118,7 @@ Module modXML
                 myPilotData.pilot_tf = CInt(node.ChildNodes.Item(2).InnerText)
                 myPilotData.pilot_mf = CInt(node.ChildNodes.Item(3).InnerText)
                 myPilotData.pilot_rating = CDec(node.ChildNodes.Item(4).InnerText)
-                myPilotData.pilot_lo = CStr(node.ChildNodes.Item(5).InnerText)
+                myPilotData.pilot_lo = node.ChildNodes.Item(5).InnerText
                 myPilotData.pilot_passengers = CInt(node.ChildNodes.Item(6).InnerText)
                 myPilotData.pilot_cargo = CInt(node.ChildNodes.Item(7).InnerText)
                 myPilotData.pilot_ab = CDec(node.ChildNodes.Item(8).InnerText)
@@ -130,10 +130,10 @@ Module modXML
             If CheckRefresh = 1 Then
                 For Each node In nList
                     myPilotData.pilot_rankid = CInt(node.ChildNodes.Item(0).InnerText)
-                    myPilotData.pilot_rankname = CStr(node.ChildNodes.Item(1).InnerText)
+                    myPilotData.pilot_rankname = node.ChildNodes.Item(1).InnerText
                     myPilotData.pilot_salary = CDec(node.ChildNodes.Item(3).InnerText)
                     myPilotData.pilot_othrs = CInt(node.ChildNodes.Item(4).InnerText)
-                    myPilotData.pilot_certs = CStr(node.ChildNodes.Item(5).InnerText)
+                    myPilotData.pilot_certs = node.ChildNodes.Item(5).InnerText
                 Next
                 NewRank = True
             Else
@@ -165,9 +165,9 @@ Module modXML
                 nList = doc.SelectNodes("/refresh/transactions/transaction")
                 For Each node In nList
                     myTransactions(i).trans_id = CInt(node.ChildNodes.Item(0).InnerText)
-                    myTransactions(i).trans_type = CStr(node.ChildNodes.Item(1).InnerText)
+                    myTransactions(i).trans_type = node.ChildNodes.Item(1).InnerText
                     myTransactions(i).trans_amount = CDec(node.ChildNodes.Item(2).InnerText)
-                    myTransactions(i).trans_disc = CStr(node.ChildNodes.Item(3).InnerText)
+                    myTransactions(i).trans_disc = node.ChildNodes.Item(3).InnerText
                     myTransactions(i).trans_date = CInt(node.ChildNodes.Item(4).InnerText)
                     i += 1
                 Next
@@ -239,31 +239,31 @@ Module modXML
             nList = doc.SelectNodes("/logbook/flight")
             For Each node In nList
                 myLogbookData(i).fltid = CInt(node.ChildNodes.Item(0).InnerText)
-                myLogbookData(i).fltnum = CStr(node.ChildNodes.Item(1).InnerText)
-                myLogbookData(i).aircraft = CStr(node.ChildNodes.Item(2).InnerText)
-                myLogbookData(i).departed = CStr(node.ChildNodes.Item(3).InnerText)
-                myLogbookData(i).detime = CStr(node.ChildNodes.Item(4).InnerText)
-                myLogbookData(i).arrived = CStr(node.ChildNodes.Item(5).InnerText)
-                myLogbookData(i).artime = CStr(node.ChildNodes.Item(6).InnerText)
+                myLogbookData(i).fltnum = node.ChildNodes.Item(1).InnerText
+                myLogbookData(i).aircraft = node.ChildNodes.Item(2).InnerText
+                myLogbookData(i).departed = node.ChildNodes.Item(3).InnerText
+                myLogbookData(i).detime = node.ChildNodes.Item(4).InnerText
+                myLogbookData(i).arrived = node.ChildNodes.Item(5).InnerText
+                myLogbookData(i).artime = node.ChildNodes.Item(6).InnerText
                 myLogbookData(i).ftime = CDec(node.ChildNodes.Item(7).InnerText)
                 myLogbookData(i).fmiles = CInt(node.ChildNodes.Item(8).InnerText)
-                myLogbookData(i).fdate = CStr(node.ChildNodes.Item(9).InnerText)
+                myLogbookData(i).fdate = node.ChildNodes.Item(9).InnerText
                 myLogbookData(i).floaded = CInt(node.ChildNodes.Item(10).InnerText)
                 myLogbookData(i).fburned = CInt(node.ChildNodes.Item(11).InnerText)
                 myLogbookData(i).fcpax = CInt(node.ChildNodes.Item(12).InnerText)
                 myLogbookData(i).bcpax = CInt(node.ChildNodes.Item(13).InnerText)
                 myLogbookData(i).ecpax = CInt(node.ChildNodes.Item(14).InnerText)
                 myLogbookData(i).cargo = CInt(node.ChildNodes.Item(15).InnerText)
-                myLogbookData(i).tout = CStr(node.ChildNodes.Item(16).InnerText)
-                myLogbookData(i).toff = CStr(node.ChildNodes.Item(17).InnerText)
-                myLogbookData(i).ton = CStr(node.ChildNodes.Item(18).InnerText)
-                myLogbookData(i).tin = CStr(node.ChildNodes.Item(19).InnerText)
+                myLogbookData(i).tout = node.ChildNodes.Item(16).InnerText
+                myLogbookData(i).toff = node.ChildNodes.Item(17).InnerText
+                myLogbookData(i).ton = node.ChildNodes.Item(18).InnerText
+                myLogbookData(i).tin = node.ChildNodes.Item(19).InnerText
                 myLogbookData(i).fcrev = CDec(node.ChildNodes.Item(20).InnerText)
                 myLogbookData(i).bcrev = CDec(node.ChildNodes.Item(21).InnerText)
                 myLogbookData(i).ecrev = CDec(node.ChildNodes.Item(22).InnerText)
                 myLogbookData(i).crev = CDec(node.ChildNodes.Item(23).InnerText)
                 myLogbookData(i).ppay = CDec(node.ChildNodes.Item(24).InnerText)
-                myLogbookData(i).comments = CStr(node.ChildNodes.Item(25).InnerText)
+                myLogbookData(i).comments = node.ChildNodes.Item(25).InnerText
                 i = (i + 1)
             Next
             Return True
@@ -287,51 +287,49 @@ Module modXML
             Next
             If numRtes > 0 Then
                 ReDim mySchedule(numRtes)
-                Dim ii As Integer
                 nList = doc.SelectNodes("/routes/route")
                 For Each node In nList
-                    ii = i
-                    mySchedule(ii).schid = CInt(node.ChildNodes.Item(0).InnerText)
-                    mySchedule(ii).hubid = CInt(node.ChildNodes.Item(1).InnerText)
-                    mySchedule(ii).fleetid = CInt(node.ChildNodes.Item(2).InnerText)
-                    mySchedule(ii).actail = CStr(node.ChildNodes.Item(3).InnerText)
-                    mySchedule(ii).acicao = CStr(node.ChildNodes.Item(4).InnerText)
-                    mySchedule(ii).acname = CStr(node.ChildNodes.Item(5).InnerText)
-                    mySchedule(ii).acweight = CInt(node.ChildNodes.Item(6).InnerText)
-                    mySchedule(ii).accruise = CInt(node.ChildNodes.Item(7).InnerText)
-                    mySchedule(ii).acrange = CInt(node.ChildNodes.Item(8).InnerText)
-                    mySchedule(ii).fcseats = CInt(node.ChildNodes.Item(9).InnerText)
-                    mySchedule(ii).bcseats = CInt(node.ChildNodes.Item(10).InnerText)
-                    mySchedule(ii).ecseats = CInt(node.ChildNodes.Item(11).InnerText)
-                    mySchedule(ii).cargo = CInt(node.ChildNodes.Item(12).InnerText)
-                    mySchedule(ii).asm = CInt(node.ChildNodes.Item(13).InnerText)
-                    mySchedule(ii).schtype = CStr(node.ChildNodes.Item(14).InnerText)
-                    mySchedule(ii).schstat = CStr(node.ChildNodes.Item(15).InnerText)
-                    mySchedule(ii).acstat = CStr(node.ChildNodes.Item(16).InnerText)
-                    mySchedule(ii).fltnum = CStr(node.ChildNodes.Item(17).InnerText)
-                    mySchedule(ii).deicao = CStr(node.ChildNodes.Item(18).InnerText)
-                    mySchedule(ii).dename = CStr(node.ChildNodes.Item(19).InnerText)
-                    mySchedule(ii).detime = CStr(node.ChildNodes.Item(20).InnerText)
-                    mySchedule(ii).delat = CDbl(node.ChildNodes.Item(21).InnerText)
-                    mySchedule(ii).delon = CDbl(node.ChildNodes.Item(22).InnerText)
-                    mySchedule(ii).aricao = CStr(node.ChildNodes.Item(23).InnerText)
-                    mySchedule(ii).arname = CStr(node.ChildNodes.Item(24).InnerText)
-                    mySchedule(ii).artime = CStr(node.ChildNodes.Item(25).InnerText)
-                    mySchedule(ii).arlat = CDbl(node.ChildNodes.Item(26).InnerText)
-                    mySchedule(ii).arlon = CDbl(node.ChildNodes.Item(27).InnerText)
-                    mySchedule(ii).emiles = CInt(node.ChildNodes.Item(28).InnerText)
-                    mySchedule(ii).etime = CDec(node.ChildNodes.Item(29).InnerText)
-                    mySchedule(ii).fctick = CDec(node.ChildNodes.Item(30).InnerText)
-                    mySchedule(ii).bctick = CDec(node.ChildNodes.Item(31).InnerText)
-                    mySchedule(ii).ectick = CDec(node.ChildNodes.Item(32).InnerText)
-                    mySchedule(ii).ctick = CDec(node.ChildNodes.Item(33).InnerText)
-                    mySchedule(ii).avail = CStr(node.ChildNodes.Item(34).InnerText)
-                    mySchedule(ii).tflights = CInt(node.ChildNodes.Item(35).InnerText)
-                    mySchedule(ii).mflights = CInt(node.ChildNodes.Item(36).InnerText)
-                    mySchedule(ii).schgross = CDec(node.ChildNodes.Item(37).InnerText)
-                    mySchedule(ii).schnet = CDec(node.ChildNodes.Item(38).InnerText)
-                    mySchedule(ii).prerte = CStr(node.ChildNodes.Item(39).InnerText)
-                    mySchedule(ii).comments = CStr(node.ChildNodes.Item(40).InnerText)
+                    mySchedule(i).schid = CInt(node.ChildNodes.Item(0).InnerText)
+                    mySchedule(i).hubid = CInt(node.ChildNodes.Item(1).InnerText)
+                    mySchedule(i).fleetid = CInt(node.ChildNodes.Item(2).InnerText)
+                    mySchedule(i).actail = node.ChildNodes.Item(3).InnerText
+                    mySchedule(i).acicao = node.ChildNodes.Item(4).InnerText
+                    mySchedule(i).acname = node.ChildNodes.Item(5).InnerText
+                    mySchedule(i).acweight = CInt(node.ChildNodes.Item(6).InnerText)
+                    mySchedule(i).accruise = CInt(node.ChildNodes.Item(7).InnerText)
+                    mySchedule(i).acrange = CInt(node.ChildNodes.Item(8).InnerText)
+                    mySchedule(i).fcseats = CInt(node.ChildNodes.Item(9).InnerText)
+                    mySchedule(i).bcseats = CInt(node.ChildNodes.Item(10).InnerText)
+                    mySchedule(i).ecseats = CInt(node.ChildNodes.Item(11).InnerText)
+                    mySchedule(i).cargo = CInt(node.ChildNodes.Item(12).InnerText)
+                    mySchedule(i).asm = CInt(node.ChildNodes.Item(13).InnerText)
+                    mySchedule(i).schtype = node.ChildNodes.Item(14).InnerText
+                    mySchedule(i).schstat = node.ChildNodes.Item(15).InnerText
+                    mySchedule(i).acstat = node.ChildNodes.Item(16).InnerText
+                    mySchedule(i).fltnum = node.ChildNodes.Item(17).InnerText
+                    mySchedule(i).deicao = node.ChildNodes.Item(18).InnerText
+                    mySchedule(i).dename = node.ChildNodes.Item(19).InnerText
+                    mySchedule(i).detime = node.ChildNodes.Item(20).InnerText
+                    mySchedule(i).delat = CDbl(node.ChildNodes.Item(21).InnerText)
+                    mySchedule(i).delon = CDbl(node.ChildNodes.Item(22).InnerText)
+                    mySchedule(i).aricao = node.ChildNodes.Item(23).InnerText
+                    mySchedule(i).arname = node.ChildNodes.Item(24).InnerText
+                    mySchedule(i).artime = node.ChildNodes.Item(25).InnerText
+                    mySchedule(i).arlat = CDbl(node.ChildNodes.Item(26).InnerText)
+                    mySchedule(i).arlon = CDbl(node.ChildNodes.Item(27).InnerText)
+                    mySchedule(i).emiles = CInt(node.ChildNodes.Item(28).InnerText)
+                    mySchedule(i).etime = CDec(node.ChildNodes.Item(29).InnerText)
+                    mySchedule(i).fctick = CDec(node.ChildNodes.Item(30).InnerText)
+                    mySchedule(i).bctick = CDec(node.ChildNodes.Item(31).InnerText)
+                    mySchedule(i).ectick = CDec(node.ChildNodes.Item(32).InnerText)
+                    mySchedule(i).ctick = CDec(node.ChildNodes.Item(33).InnerText)
+                    mySchedule(i).avail = node.ChildNodes.Item(34).InnerText
+                    mySchedule(i).tflights = CInt(node.ChildNodes.Item(35).InnerText)
+                    mySchedule(i).mflights = CInt(node.ChildNodes.Item(36).InnerText)
+                    mySchedule(i).schgross = CDec(node.ChildNodes.Item(37).InnerText)
+                    mySchedule(i).schnet = CDec(node.ChildNodes.Item(38).InnerText)
+                    mySchedule(i).prerte = node.ChildNodes.Item(39).InnerText
+                    mySchedule(i).comments = node.ChildNodes.Item(40).InnerText
                     i += 1
                 Next
             Else
@@ -347,7 +345,6 @@ Module modXML
 
     Public Function PerformJumpseat(ByVal pid As Integer, ByVal icao As String, ByVal cost As Decimal) As Boolean
         Try
-            Dim i As Integer = 0
             Dim node As XmlNode
             Dim jumpcheck As Integer
             Dim doc As XmlDocument = New XmlDocument
@@ -357,9 +354,7 @@ Module modXML
                 jumpcheck = CInt(node.Attributes.GetNamedItem("chk").Value)
             Next
             If jumpcheck = 1 Then
-                Dim returnValue As MsgBoxResult
-                returnValue = MsgBox("Your Jumpseat To " + icao + " Is Complete. You Have Been Charged v$" + cost.ToString, MsgBoxStyle.OkOnly)
-                If returnValue = MsgBoxResult.Ok Then
+                If MsgBox("Your Jumpseat To " + icao + " Is Complete. You Have Been Charged v$" + cost.ToString, MsgBoxStyle.OkOnly) = MsgBoxResult.Ok Then
                     Return True
                 End If
             End If
@@ -372,7 +367,6 @@ Module modXML
 
     Public Function GrabShareXML(ByVal schid As Integer) As Boolean
         Try
-            Dim i As Integer = 0
             Dim node As XmlNode
             Dim doc As XmlDocument = New XmlDocument
             doc.Load("http://www.skyledger.example/rio/rio_share_get.php?schid=" + schid.ToString)
@@ -382,7 +376,7 @@ Module modXML
                 FlightShare(1) = CDec(node.ChildNodes.Item(1).InnerText)
                 FlightShare(2) = CDec(node.ChildNodes.Item(2).InnerText)
                 FlightShare(3) = CDec(node.ChildNodes.Item(3).InnerText)
-                EstFuel = CStr(node.ChildNodes.Item(4).InnerText)
+                EstFuel = node.ChildNodes.Item(4).InnerText
             Next
             Return True
         Catch ex As Exception
@@ -398,7 +392,6 @@ Module modXML
 
     Public Function GrabWeather(ByVal icao As String, ByVal wxloc As Integer) As Boolean
         Try
-            Dim i As Integer = 0
             Dim xChecked As Integer
             Dim node As XmlNode
             Dim doc As XmlDocument = New XmlDocument
@@ -471,15 +464,14 @@ Module modXML
 
     Public Function GrabDeNav(ByVal deicao As String) As Boolean
         Try
-            Dim i As Integer = 0
             Dim node As XmlNode
             Dim doc As XmlDocument = New XmlDocument
             doc.Load("http://www.skyledger.example/input/runways.php?id=" + deicao)
             Dim nList As XmlNodeList = doc.SelectNodes("/runways")
             For Each node In nList
-                DeNavData(0) = CStr(node.ChildNodes.Item(0).InnerText)
-                DeNavData(1) = CStr(node.ChildNodes.Item(1).InnerText)
-                DeNavData(2) = CStr(node.ChildNodes.Item(2).InnerText)
+                DeNavData(0) = node.ChildNodes.Item(0).InnerText
+                DeNavData(1) = node.ChildNodes.Item(1).InnerText
+                DeNavData(2) = node.ChildNodes.Item(2).InnerText
             Next
             Return True
         Catch ex As Exception
@@ -491,15 +483,14 @@ Module modXML
 
     Public Function GrabArNav(ByVal aricao As String) As Boolean
         Try
-            Dim i As Integer = 0
             Dim node As XmlNode
             Dim doc As XmlDocument = New XmlDocument
             doc.Load("http://www.skyledger.example/input/runways.php?id=" + aricao)
             Dim nList As XmlNodeList = doc.SelectNodes("/runways")
             For Each node In nList
-                ArNavData(0) = CStr(node.ChildNodes.Item(0).InnerText)
-                ArNavData(1) = CStr(node.ChildNodes.Item(1).InnerText)
-                ArNavData(2) = CStr(node.ChildNodes.Item(2).InnerText)
+                ArNavData(0) = node.ChildNodes.Item(0).InnerText
+                ArNavData(1) = node.ChildNodes.Item(1).InnerText
+                ArNavData(2) = node.ChildNodes.Item(2).InnerText
             Next
             Return True
         Catch ex As Exception
