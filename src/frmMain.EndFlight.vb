@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Take Off Events"
+#Region "Landing And End Of Flight Events"
 
 #Region "After Landing - tmrAfterLanding_Tick"
     ''' <summary>

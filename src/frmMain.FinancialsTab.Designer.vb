@@ -1,7 +1,7 @@
 Imports System.Math
 Imports System.Data.OleDb
 Imports Microsoft.Win32
-Partial Public Class frmMain 'Start of MAIN form
+Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "Designer"
@@ -1094,4 +1094,4 @@ Partial Public Class frmMain 'Start of MAIN form
     End Sub
 #End Region
 
-End Class 'End of the Main ACARS form
+End Class

@@ -213,7 +213,7 @@ Partial Public Class frmMain
             If myData(2) = False Then 'MAIN-DATA multi-use trigger (myScheduleData = 2)
                 If GrabScheduleData(myVAData.va_id) = True Then
 
-                    'd = put table together and show it to user
+                    'put table together and show it to user
                     For i = 0 To (UBound(mySchedule) - 1)
                         DGVRoutes.Rows.Add(mySchedule(i).schid, mySchedule(i).fltnum, mySchedule(i).deicao, mySchedule(i).aricao, mySchedule(i).acicao & " - " & mySchedule(i).actail, mySchedule(i).etime, mySchedule(i).emiles, mySchedule(i).avail)
                     Next
@@ -229,7 +229,7 @@ Partial Public Class frmMain
                     Cursor = Cursors.Default
                 End If
             Else
-                'd = put table together and show it to user
+                'put table together and show it to user
                 For i = 0 To (UBound(mySchedule) - 1)
                     DGVRoutes.Rows.Add(mySchedule(i).schid, mySchedule(i).fltnum, mySchedule(i).deicao, mySchedule(i).aricao, mySchedule(i).acicao & " - " & mySchedule(i).actail, mySchedule(i).etime, mySchedule(i).emiles, mySchedule(i).avail)
                 Next
